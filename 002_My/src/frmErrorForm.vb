@@ -1,0 +1,9 @@
+''' <summary>
+''' Error dialog: short message on top, scrollable full details below.
+''' </summary>
+Public Class frmErrorForm
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class

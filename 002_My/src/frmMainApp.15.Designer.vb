@@ -1,0 +1,60 @@
+Partial Class frmMainApp
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtGFlagLabel14 As System.Windows.Forms.TextBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription13 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel13 As System.Windows.Forms.TextBox
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription12 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel12 As System.Windows.Forms.TextBox
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription11 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel11 As System.Windows.Forms.TextBox
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription10 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents txtGFlagDescription1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtGFlagLabel1 As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents tabGenericSettings1 As System.Windows.Forms.TabPage
+
+End Class
