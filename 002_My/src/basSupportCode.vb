@@ -1,5 +1,5 @@
 Option Explicit On
-Imports CYMELIO.CodegenTools
+Imports C3I.CodegenTools
 Imports System.Drawing
 Imports MySql.Data
 Imports MySql.Data.MySqlClient
@@ -459,24 +459,7 @@ Module basSupportCode
                     Else
                         setDirty = CBool(column.Values("IsDirty").Value)
                     End If
-                    ' Now add in python common script vars
-                    For Each item2 As KeyValuePair(Of String, PropertyValue) In column.Values
-                        engine.Globals(item2.Key) = GetValue(column.Values, item2.Key)
-                    Next
-                    engine.Globals("column") = column
-                    engine.Globals("IsPrimaryKey") = column.IsKey
-                    engine.Globals("IsForeignKey") = column.IsForeignKey
-                    engine.Globals("IsVirtualField") = column.IsVirtualField
-                    ' Values must already hold IsAssociation, IS_NULLABLE and ISIDENTITY, or the
-                    ' indexer throws KeyNotFoundException.
-                    engine.Globals("IsAssociation") = ConvBool(column.Values("IsAssociation").Value)
-                    engine.Globals("IS_NULLABLE") = ConvBool(column.Values("IS_NULLABLE").Value)
-                    engine.Globals("ISIDENTITY") = ConvBool(column.Values("ISIDENTITY").Value)
-                    engine.Globals("FieldName") = column.Name
-                    engine.Globals("BaseDataType") = column.BaseDataType
-                    engine.Globals("GenericType") = column.GenericType
-                    engine.Globals("Ignore") = column.Ignore
-                    engine.Globals("NativeFieldType") = column.NativeFieldType
+                    SetColumnGlobals(engine, column)
                     ' Execute field level scripts
                     For Each propFunc As PairValue In layoutConfig.FieldFunctions
                         If propFunc.Type = "Field" Then
@@ -505,6 +488,31 @@ Module basSupportCode
             Next
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Gives field functions and a detail's logic the column's values, its flags and its types as
+    ''' Python globals.
+    ''' </summary>
+    Public Sub SetColumnGlobals(ByVal engine As PythonEngine, ByVal column As Column)
+        ' Now add in python common script vars
+        For Each item2 As KeyValuePair(Of String, PropertyValue) In column.Values
+            engine.Globals(item2.Key) = GetValue(column.Values, item2.Key)
+        Next
+        engine.Globals("column") = column
+        engine.Globals("IsPrimaryKey") = column.IsKey
+        engine.Globals("IsForeignKey") = column.IsForeignKey
+        engine.Globals("IsVirtualField") = column.IsVirtualField
+        ' Values must already hold IsAssociation, IS_NULLABLE and ISIDENTITY, or the
+        ' indexer throws KeyNotFoundException.
+        engine.Globals("IsAssociation") = ConvBool(column.Values("IsAssociation").Value)
+        engine.Globals("IS_NULLABLE") = ConvBool(column.Values("IS_NULLABLE").Value)
+        engine.Globals("ISIDENTITY") = ConvBool(column.Values("ISIDENTITY").Value)
+        engine.Globals("FieldName") = column.Name
+        engine.Globals("BaseDataType") = column.BaseDataType
+        engine.Globals("GenericType") = column.GenericType
+        engine.Globals("Ignore") = column.Ignore
+        engine.Globals("NativeFieldType") = column.NativeFieldType
     End Sub
 
     Public Function CompString(ByVal tableOb As DBObject) As Boolean

@@ -1,4 +1,4 @@
-Imports CYMELIO.CodegenTools
+Imports C3I.CodegenTools
 Imports Microsoft.Scripting.Hosting
 Imports Microsoft.Scripting.Runtime
 
@@ -198,12 +198,12 @@ Partial Public Class frmMainApp
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         Dim controlNode As TreeNode = Me.TreeView1.SelectedNode
-        Dim templateNode As New CYMELIO.CodegenTools.SectionTemplate
+        Dim templateNode As New C3I.CodegenTools.SectionTemplate
         Dim lidirty As Boolean
 
         ' This is read before any field is loaded, so the check at the end can tell whether the
         ' page was clean before this selection.
-        lidirty = idDirty.Item(selectedPage)
+        lidirty = idDirty(selectedPage)
 
         selectedLevel = controlNode.Level
 
@@ -223,8 +223,8 @@ Partial Public Class frmMainApp
             ' added only when cboFieldType has text. In this section branch that text is left over
             ' from the last detail node shown.
             If controlNode.Tag.Conditions Is Nothing Then
-                Dim condnCur As New CYMELIO.CodegenTools.Condition
-                conditionArray = New System.ComponentModel.BindingList(Of CYMELIO.CodegenTools.Condition)
+                Dim condnCur As New C3I.CodegenTools.Condition
+                conditionArray = New System.ComponentModel.BindingList(Of C3I.CodegenTools.Condition)
 
                 If cboFieldType.Text <> "" Then
                     conditionArray.Add(condnCur)
@@ -253,8 +253,8 @@ Partial Public Class frmMainApp
             SectionsPanel.Visible = False
             If controlNode.Tag.Conditions Is Nothing Then
 
-                Dim condnCur As New CYMELIO.CodegenTools.Condition
-                conditionArray = New System.ComponentModel.BindingList(Of CYMELIO.CodegenTools.Condition)
+                Dim condnCur As New C3I.CodegenTools.Condition
+                conditionArray = New System.ComponentModel.BindingList(Of C3I.CodegenTools.Condition)
 
                 ' Here cboFieldType was just set from this node, so the blank condition depends on
                 ' the node's own FieldType.
@@ -278,7 +278,7 @@ Partial Public Class frmMainApp
         If btnSaveFile.Enabled = True And lidirty = False Then
 
             btnSaveFile.Enabled = False
-            idDirty.Item(selectedPage) = False
+            idDirty(selectedPage) = False
         End If
         RefreshAddDeleteButtons()
 
@@ -348,8 +348,8 @@ Partial Public Class frmMainApp
     Private Sub DeletecmdAddDataType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim controlNode As TreeNode = Me.TreeView1.SelectedNode
         Dim nodeNew As New TreeNode
-        Dim templateNode As New CYMELIO.CodegenTools.SectionTemplate
-        Dim detailNode As New CYMELIO.CodegenTools.DataType
+        Dim templateNode As New C3I.CodegenTools.SectionTemplate
+        Dim detailNode As New C3I.CodegenTools.DataType
         ' The selected node must be a section node whose Tag converts to SectionTemplate;
         ' otherwise this assignment throws.
         templateNode = controlNode.Tag
