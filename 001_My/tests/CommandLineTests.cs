@@ -16,6 +16,7 @@ public class CommandLineTests
             RedirectStandardOutput = true,
         };
         start.EnvironmentVariables["MONO_IOMAP"] = "all";
+        start.EnvironmentVariables.Remove("DISPLAY"); // the command line runs with no display
         using (var process = Process.Start(start))
         {
             string output = process.StandardOutput.ReadToEnd();
