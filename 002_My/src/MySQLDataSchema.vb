@@ -36,6 +36,7 @@ Public Class MySQLDataSchema
         ' query starts, because a connection can hold only one open reader.
         PopulateDataTypes()
         PopulatePrimaryKeys()
+        PopulateForeignKeys()
         PopulateFields()
 
     End Sub
@@ -94,7 +95,7 @@ Public Class MySQLDataSchema
     Public Overrides Sub PopulateForeignKeys()
 
 
-        strSQL = "Select Case k.column_name " & vbCrLf
+        strSQL = "Select k.column_name, k.referenced_table_name, k.referenced_column_name, k.constraint_name, k.referenced_table_schema " & vbCrLf
         strSQL = strSQL & "FROM information_schema.table_constraints t " & vbCrLf
         strSQL = strSQL & "                      JOIN information_schema.key_column_usage k " & vbCrLf
         strSQL = strSQL & "                      USING(constraint_name,table_schema,table_name) " & vbCrLf
@@ -109,9 +110,11 @@ Public Class MySQLDataSchema
 
         While reader.Read()
             If ForeignKeys.ContainsKey(reader.GetString(0)) = False Then
-                Dim references(2) As String
+                Dim references(3) As String
+                references(0) = reader.GetString(4)
                 references(1) = reader.GetString(1)
                 references(2) = reader.GetString(2)
+                references(3) = reader.GetString(3)
                 _foreignKeys.Add(reader.GetString(0), references)
             End If
         End While
@@ -134,6 +137,7 @@ Public Class MySQLDataSchema
         cmd.Parameters.AddWithValue("@table", _TableName)
         cmd.Parameters.AddWithValue("@schema", Me.DatabaseName)
         reader = cmd.ExecuteReader()
+        _columnsList.Clear()
 
         While reader.Read()
             Dim newItem As New Dictionary(Of String, String)
@@ -197,7 +201,7 @@ Public Class MySQLDataSchema
         aryTables.Clear()
 
         While reader.Read()
-
+            aryTables.Add(New DBObject With {.Name = reader.GetString(0), .Schema = _DatabaseName})
         End While
 
         conn.Close()
@@ -222,17 +226,43 @@ Public Class MySQLDataSchema
 
     End Sub
 
+    ''' <summary>The .NET type of a MySQL column type, "Object" for one not listed.</summary>
     Public Overrides Function GetDataType(ByVal strNativeType As String) As String
-        Return ""
+        Select Case LCase(strNativeType)
+            Case "tinyint" : Return "SByte"
+            Case "smallint" : Return "Int16"
+            Case "mediumint", "int", "integer", "year" : Return "Int32"
+            Case "bigint" : Return "Int64"
+            Case "bit" : Return "UInt64"
+            Case "float" : Return "Single"
+            Case "double", "real" : Return "Double"
+            Case "decimal", "numeric" : Return "Decimal"
+            Case "date", "datetime", "timestamp" : Return "DateTime"
+            Case "time" : Return "TimeSpan"
+            Case "char", "varchar", "tinytext", "text", "mediumtext", "longtext", "enum", "set", "json" : Return "String"
+            Case "binary", "varbinary", "tinyblob", "blob", "mediumblob", "longblob" : Return "Byte[]"
+            Case Else : Return "Object"
+        End Select
     End Function
 
+    ''' <summary>The group of cboDataTypes a MySQL column type belongs to, "" for none.</summary>
     Public Overrides Function GetGenericColumnType(ByVal strNativeType As String) As String
-        Return ""
+        Select Case LCase(strNativeType)
+            Case "char", "varchar", "tinytext", "text", "mediumtext", "longtext", "enum", "set", "json" : Return "String Types"
+            Case "tinyint", "smallint", "mediumint", "int", "integer", "bigint", "year" : Return "Integer Types"
+            Case "decimal", "numeric", "float", "double", "real" : Return "Decimal Type"
+            Case "date", "datetime", "timestamp", "time" : Return "Date Types"
+            Case Else : Return ""
+        End Select
     End Function
 
 
+    ''' <summary>Marks the table a view when information_schema lists it among the views; uses PopulateTableInfo's connection.</summary>
     Public Overrides Sub CheckIfView()
-
+        cmd = New MySqlCommand("SELECT COUNT(*) FROM information_schema.VIEWS WHERE TABLE_SCHEMA=@schema AND TABLE_NAME=@table", conn)
+        cmd.Parameters.AddWithValue("@schema", Me.DatabaseName)
+        cmd.Parameters.AddWithValue("@table", Me.TableName)
+        _IsView = CInt(cmd.ExecuteScalar()) > 0
     End Sub
 
 End Class

@@ -23,24 +23,16 @@ Partial Public Class frmMainApp
         For Each page As Control In {tabColumnInfo, tabColumnInfo2, tabTableTabPage1, tabTableTabPage2}
             PopulateToolTips(page, True)
         Next
+        JoinTemplateEditors()
+        JoinPageEditors()
+        JoinDatabaseEditors()
         Dim defaultSettings As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.dbs")
         If IO.File.Exists(defaultSettings) Then layoutConfig = CType(Utils.LoadSerializedFile(defaultSettings), ConfigSettings)
         LoadConfigSettingsFlags()
         LoadFlagsWithConfigSettings()
+        pageObjects(3) = layoutConfig
+        If IO.File.Exists(defaultSettings) Then titleBar(3) = defaultSettings
         NewPageFile(0)
-    End Sub
-
-    ''' <summary>A new, unsaved file of the page's kind in pageObjects(page), shown on the page.</summary>
-    Public Sub NewPageFile(ByVal page As Integer)
-        Select Case page
-            Case 0
-                Dim layout As New LayoutTemplate With {.LayoutName = "New Layout", .Version = 2}
-                layout.MainLevels.Add(New MainLevelTemplate With {.LayoutName = "Root Level"})
-                pageObjects(0) = layout
-                CreateTreeView(TreeView1, layout)
-        End Select
-        titleBar(page) = ""
-        idDirty(page) = False
     End Sub
 
     ''' <summary>Marks the page shown as changed since its file was loaded or saved.</summary>
