@@ -1,0 +1,104 @@
+Public Class TemplatePageTests
+    <Fact>
+    Public Sub ALayoutBuiltInTheTreeIsSavedAndLoadedAgain()
+        Dim form As frmMainApp = OpenOnPage(0)
+        form.btnNewFile.PerformClick()
+        form.btnAddNewItem2.PerformClick()
+        form.txtRootDescription.Text = "Classes"
+        form.txtRootPreTemplate.Text = "class <#TableName#>"
+        form.btnAddNewItem.PerformClick()
+        form.txtDescription.Text = "Fields"
+        form.txtSectionDetail.Text = "<#FieldName#>"
+        Dim section As TreeNode = form.TreeView1.SelectedNode
+        form.btnAddNewItem.PerformClick()
+        form.txtDetailType.Text = "Keys"
+        form.cboFieldType.SelectedItem = "Primary keys only"
+        form.cboNextStep.SelectedIndex = 2
+        form.TreeView1.SelectedNode = section
+        form.btnAddNewItem.PerformClick()
+        form.cboLevel.SelectedItem = "1"
+        form.chkIsEmpty.Checked = True
+        Assert.True(form.btnSaveFile.Enabled)
+        Dim file As String = IO.Path.Combine(NewFolder(), "my.tld")
+        form.SavePageFile(0, file)
+        Assert.False(form.btnSaveFile.Enabled)
+
+        form.btnNewFile.PerformClick()
+        Assert.Equal(1, form.TreeView1.Nodes.Count)
+        form.LoadPageFile(0, file)
+        Dim root As TreeNode = NodeNamed(form.TreeView1.Nodes, "Classes")
+        Dim fields As TreeNode = NodeNamed(root.Nodes, "Fields")
+        Assert.Equal({"Keys", "New type"}, fields.Nodes.Cast(Of TreeNode).Select(Function(node) node.Text).ToArray)
+        Dim keys As DataType = CType(fields.Nodes(0).Tag, DataType)
+        Assert.Equal({"Primary keys only", "2"}, {keys.FieldType, keys.NextStep.ToString})
+        Dim second As DataType = CType(fields.Nodes(1).Tag, DataType)
+        Assert.Equal({"1", "True"}, {second.Level.ToString, second.EmptyField.ToString})
+        form.TreeView1.SelectedNode = root
+        Assert.Equal("class <#TableName#>", form.txtRootPreTemplate.Text)
+        form.TreeView1.SelectedNode = fields
+        Assert.Equal("<#FieldName#>", form.txtSectionDetail.Text)
+        Assert.False(form.btnSaveFile.Enabled)
+        Assert.Equal("YAC Gen - " & file, form.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddAndDeleteFollowTheKindOfNodeSelected()
+        Dim form As frmMainApp = OpenOnPage(0)
+        form.btnNewFile.PerformClick()
+        Dim layout As LayoutTemplate = CType(pageObjects(0), LayoutTemplate)
+        Dim root As TreeNode = form.TreeView1.Nodes(0)
+        Assert.False(form.btnDeleteItem.Enabled)
+        form.btnAddNewItem.PerformClick()
+        Dim section As TreeNode = form.TreeView1.SelectedNode
+        Assert.Equal("section", section.ImageKey)
+        form.btnAddNewItem.PerformClick()
+        Dim detail As TreeNode = form.TreeView1.SelectedNode
+        Assert.Same(detail.Tag, layout.MainLevels(0).Sections(0).DataTypes.Single)
+        Assert.False(form.btnAddNewItem.Enabled)
+
+        form.btnDeleteItem.PerformClick()
+        Assert.Empty(layout.MainLevels(0).Sections(0).DataTypes)
+        Assert.Equal(0, section.Nodes.Count)
+        form.TreeView1.SelectedNode = section
+        form.btnDeleteItem.PerformClick()
+        Assert.Empty(layout.MainLevels(0).Sections)
+
+        form.btnAddNewItem2.PerformClick()
+        Assert.Equal(2, layout.MainLevels.Count)
+        form.btnDeleteItem.PerformClick()
+        form.TreeView1.SelectedNode = root
+        Assert.False(form.btnDeleteItem.Enabled)
+        Assert.Equal(1, layout.MainLevels.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AVersion0LayoutIsUpgradedWhenLoaded()
+        Dim old As New LayoutTemplate With {.LayoutName = "Old", .PrefixTemplate = "{"}
+        old.Sections.Add(New SectionTemplate With {.Description = "Body"})
+        Dim file As String = IO.Path.Combine(NewFolder(), "old.tld")
+        Utils.SaveSerializedFile(file, old)
+        Dim form As frmMainApp = OpenOnPage(0)
+        form.LoadPageFile(0, file)
+        Assert.Equal(2, CType(pageObjects(0), LayoutTemplate).Version)
+        Assert.Equal("Body", NodeNamed(form.TreeView1.Nodes, "Old").Nodes(0).Text)
+        Assert.Equal("{", form.txtRootPreTemplate.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EditsMarkOnlyTheirPageChanged()
+        Dim form As frmMainApp = OpenOnPage(0)
+        form.btnNewFile.PerformClick()
+        form.btnAddNewItem.PerformClick()
+        form.btnNewFile.PerformClick()
+        Assert.False(form.btnSaveFile.Enabled)
+        form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
+        form.txtRootPostTemplate.Text = "}"
+        Assert.True(form.btnSaveFile.Enabled)
+        form.tabLayout.SelectedIndex = 2
+        Assert.Equal("Save Generation Properties", form.btnSaveFile.Text)
+        Assert.False(form.btnSaveFile.Enabled)
+        form.tabLayout.SelectedIndex = 0
+        Assert.True(form.btnSaveFile.Enabled)
+        Assert.Equal("}", CType(pageObjects(0), LayoutTemplate).MainLevels(0).PostFixTemplate)
+    End Sub
+End Class
