@@ -14,7 +14,7 @@ fi
 mariadb --socket=$socket < 002_My/tests/setup.sql || echo "MariaDB is not there: the database tests will fail"
 dotnet build 002_My/tests/AppTests.vbproj -c Release -v q -nologo && dotnet build 001_My/tests/yacgencl.Tests.csproj -c Release -v q -nologo || exit 1
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" 002_My/tests/bin/Release/net48/AppTests.dll \
+timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" 002_My/tests/bin/Release/net48/AppTests.dll \
   001_My/tests/bin/Release/net48/yacgencl.Tests.dll -noshadow -xml test-results.xml
 python3 - <<'PY'
 import xml.etree.ElementTree as tree, sys

@@ -8,6 +8,7 @@ Public Class StartTests
         Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.dbs")
         Utils.SaveSerializedFile(path, settings)
         Try
+            My.MyProject.Forms.frmMainApp = Nothing
             Dim form As frmMainApp = My.MyProject.Forms.frmMainApp
             form.Show()
             Application.DoEvents()

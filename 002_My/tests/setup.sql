@@ -10,3 +10,8 @@ CREATE TABLE customers (id INT PRIMARY KEY AUTO_INCREMENT, name VARCHAR(50) NOT 
 CREATE TABLE orders (id INT PRIMARY KEY, customer_id INT, note TEXT,
   CONSTRAINT fk_orders_customer FOREIGN KEY (customer_id) REFERENCES customers(id));
 CREATE VIEW customer_names AS SELECT id, name FROM customers;
+-- The re-populate test makes its own table here.
+DROP DATABASE IF EXISTS codegen_repop;
+CREATE DATABASE codegen_repop;
+GRANT ALL ON codegen_repop.* TO 'codegen'@'127.0.0.1';
+GRANT ALL ON codegen_repop.* TO 'codegen'@'localhost';
