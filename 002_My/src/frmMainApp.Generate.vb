@@ -48,9 +48,9 @@ Partial Public Class frmMainApp
         layoutConfig.PairValues("FunctionCode")(1) = txtFunctionCode.Text
     End Sub
 
-    ''' <summary>cboDBs lists the databases of the database file named on the page.</summary>
-    Private Sub ListDatabases()
-        Dim databaseName As String = tgenerateParameters.Values("DatabaseName")
+    ''' <summary>cboDBs lists the databases of the database file named on the page, when shown and when opened.</summary>
+    Private Sub ListDatabases() Handles cboDBs.DropDown
+        Dim databaseName As String = cboDBs.Text
         listedServer = Nothing
         cboDBs.Items.Clear()
         clbTables.Items.Clear()

@@ -95,6 +95,7 @@ Public Class TemplatePageTests
         form.txtRootPostTemplate.Text = "}"
         Assert.True(form.btnSaveFile.Enabled)
         form.tabLayout.SelectedIndex = 2
+        form.btnNewFile.PerformClick()
         Assert.Equal("Save Generation Properties", form.btnSaveFile.Text)
         Assert.False(form.btnSaveFile.Enabled)
         form.tabLayout.SelectedIndex = 0
