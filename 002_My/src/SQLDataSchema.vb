@@ -152,29 +152,26 @@ Public Class SQLDataSchema
     End Sub
 
     Public Overrides Function GetDatabases() As List(Of String)
-        Dim databases As New List(Of String)
-        Using connection As New SqlConnection(ConnectionString)
-            connection.Open()
-            Using sqlReader As SqlDataReader = New SqlCommand("SELECT name FROM sys.databases WHERE database_id > 4 ORDER BY name", connection).ExecuteReader()
-                While sqlReader.Read()
-                    databases.Add(sqlReader.GetString(0))
-                End While
-            End Using
-        End Using
-        Return databases
+        Return ReadRows("SELECT name FROM sys.databases WHERE database_id > 4 ORDER BY name", Function(row) row.GetString(0))
     End Function
 
     Public Overrides Function GetTables() As List(Of DBObject)
-        Dim tables As New List(Of DBObject)
+        Return ReadRows("SELECT TABLE_NAME, TABLE_SCHEMA FROM INFORMATION_SCHEMA.TABLES ORDER BY TABLE_NAME",
+                        Function(row) New DBObject With {.Name = row.GetString(0), .Schema = row.GetString(1)})
+    End Function
+
+    ''' <summary>Each row of a query on a connection of its own, made into an item.</summary>
+    Private Function ReadRows(Of T)(ByVal sql As String, ByVal item As Func(Of SqlDataReader, T)) As List(Of T)
+        Dim rows As New List(Of T)
         Using connection As New SqlConnection(ConnectionString)
             connection.Open()
-            Using sqlReader As SqlDataReader = New SqlCommand("SELECT TABLE_NAME, TABLE_SCHEMA FROM INFORMATION_SCHEMA.TABLES ORDER BY TABLE_NAME", connection).ExecuteReader()
+            Using sqlReader As SqlDataReader = New SqlCommand(sql, connection).ExecuteReader()
                 While sqlReader.Read()
-                    tables.Add(New DBObject With {.Name = sqlReader.GetString(0), .Schema = sqlReader.GetString(1)})
+                    rows.Add(item(sqlReader))
                 End While
             End Using
         End Using
-        Return tables
+        Return rows
     End Function
 
     Public Overrides Function GetStoredProcedures() As List(Of DBObject)

@@ -16,6 +16,11 @@ Namespace C3I.CodegenTools
         End Sub
 
         Public Property Value As String
+
+        ''' <summary>An empty value for each name.</summary>
+        Friend Shared Function Blank(ByVal names As IEnumerable(Of String)) As Dictionary(Of String, PropertyValue)
+            Return names.ToDictionary(Function(name) name, Function(name) New PropertyValue("", False))
+        End Function
     End Class
 
     ''' <summary>
@@ -47,14 +52,8 @@ Namespace C3I.CodegenTools
             "PixelWidth2", "PixelWidth3", "Snippet1", "Snippet2", "TabStop", "XCoord", "XCoord2", "XCoord3", "YCoord",
             "YCoord2", "YCoord3"}
 
-        Public Sub New()
-            For Each name As String In ValueNames
-                Values.Add(name, New PropertyValue("", False))
-            Next
-        End Sub
-
         Public Property Name As String
-        Public Property Values As New Dictionary(Of String, PropertyValue)
+        Public Property Values As Dictionary(Of String, PropertyValue) = PropertyValue.Blank(ValueNames)
         Public Property IsKey As Boolean
         Public Property IsForeignKey As Boolean
         Public Property IsVirtualField As Boolean
@@ -77,14 +76,8 @@ Namespace C3I.CodegenTools
             "TablePixelWidth", "TablePixelWidth2", "TableRowCount", "TableSnippet1", "TableSnippet2", "TableXCoord",
             "TableXCoord2", "TableYCoord", "TableYCoord2"}
 
-        Public Sub New()
-            For Each name As String In PropertyNames
-                Properties.Add(name, New PropertyValue("", False))
-            Next
-        End Sub
-
         Public Property Name As String
-        Public Property Properties As New Dictionary(Of String, PropertyValue)
+        Public Property Properties As Dictionary(Of String, PropertyValue) = PropertyValue.Blank(PropertyNames)
         Public Property Columns As New List(Of Column)
         Public Property ForeignTables As New List(Of String())
     End Class
