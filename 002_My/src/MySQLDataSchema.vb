@@ -3,8 +3,8 @@ Imports System.Text
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' MySQL implementation of DataSchema. It reads one table's column types, primary keys and column
-''' details over a single connection that PopulateTableInfo opens.
+''' MySQL implementation of DataSchema. It reads one table's column types, primary and foreign keys and
+''' column details over a single connection that PopulateTableInfo opens.
 ''' </summary>
 Public Class MySQLDataSchema
     Inherits DataSchema
@@ -32,7 +32,7 @@ Public Class MySQLDataSchema
         conn.ConnectionString = Me._ConnectionString
         conn.Open()
 
-        ' These three share conn and the reader field, and each closes its reader before the next
+        ' These four share conn and the reader field, and each closes its reader before the next
         ' query starts, because a connection can hold only one open reader.
         PopulateDataTypes()
         PopulatePrimaryKeys()
