@@ -7,6 +7,8 @@ Partial Public Class frmMainApp
     Public Sub New()
         InitializeComponent()
         mainForm = Me
+        selectedPage = tabLayout.SelectedIndex
+        showingPage = True
         propertyDict = New Dictionary(Of String, Control)
         For Each grid As DataGridView In {dgvConditions, dgvSecConditions}
             AddColumn("PropertyName", grid, New DataGridViewTextBoxColumn, Nothing, 140, "Property")
@@ -30,6 +32,7 @@ Partial Public Class frmMainApp
         If IO.File.Exists(defaultSettings) Then layoutConfig = CType(Utils.LoadSerializedFile(defaultSettings), ConfigSettings)
         LoadConfigSettingsFlags()
         LoadFlagsWithConfigSettings()
+        showingPage = False
         pageObjects(3) = layoutConfig
         If IO.File.Exists(defaultSettings) Then titleBar(3) = defaultSettings
         NewPageFile(0)
