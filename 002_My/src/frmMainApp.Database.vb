@@ -20,6 +20,7 @@ Partial Public Class frmMainApp
     ''' <summary>Shows the panel of the node's kind, filled from its object through the controls' Tags.</summary>
     Private Sub tvwDatabaseLO_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles tvwDatabaseLO.AfterSelect
         Dim kind As String = NodeKind(e.Node)
+        Dim wasShowing As Boolean = showingPage
         showingPage = True
         pnlServerInfo.Visible = kind = "root"
         pnlDatabaseInfo.Visible = kind = "db"
@@ -61,7 +62,7 @@ Partial Public Class frmMainApp
                     valsgrid.Rows.Add(value.Key, value.Value.Value)
                 Next
         End Select
-        showingPage = False
+        showingPage = wasShowing
         RefreshAddDeleteButtons()
     End Sub
 

@@ -8,7 +8,6 @@ Partial Public Class frmMainApp
         InitializeComponent()
         mainForm = Me
         selectedPage = tabLayout.SelectedIndex
-        showingPage = True
         propertyDict = New Dictionary(Of String, Control)
         For Each grid As DataGridView In {dgvConditions, dgvSecConditions}
             AddColumn("PropertyName", grid, New DataGridViewTextBoxColumn, Nothing, 140, "Property")
@@ -29,12 +28,11 @@ Partial Public Class frmMainApp
         JoinPageEditors()
         JoinDatabaseEditors()
         Dim defaultSettings As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.dbs")
-        If IO.File.Exists(defaultSettings) Then layoutConfig = CType(Utils.LoadSerializedFile(defaultSettings), ConfigSettings)
-        LoadConfigSettingsFlags()
-        LoadFlagsWithConfigSettings()
-        showingPage = False
-        pageObjects(3) = layoutConfig
-        If IO.File.Exists(defaultSettings) Then titleBar(3) = defaultSettings
+        If IO.File.Exists(defaultSettings) Then
+            ShowPageObject(3, Utils.LoadSerializedFile(defaultSettings), defaultSettings)
+        Else
+            ShowPageObject(3, layoutConfig, "")
+        End If
         NewPageFile(0)
     End Sub
 

@@ -86,11 +86,12 @@ Namespace C3I.CodegenTools
         ''' <summary>The tables Process and CheckedItems choose, less those marked IgnoreTable.</summary>
         Private Function SelectedTables() As List(Of TableLayout)
             Dim checkedNames As New List(Of String)(Parameter("CheckedItems").Split({"|"c}, StringSplitOptions.RemoveEmptyEntries))
+            Dim process As String = Parameter("Process")
             Dim tables As New List(Of TableLayout)
             For Each table As TableLayout In _database.TableLayouts.Values
                 Dim isView As Boolean = ConvBool(TableProperty(table, "IsView"))
                 Dim wanted As Boolean
-                Select Case Parameter("Process")
+                Select Case process
                     Case "All Tables"
                         wanted = Not isView
                     Case "All Views"
@@ -100,7 +101,7 @@ Namespace C3I.CodegenTools
                     Case Else
                         wanted = True
                 End Select
-                If wanted AndAlso Parameter("Process") <> "Single Table or View" AndAlso checkedNames.Count > 0 Then
+                If wanted AndAlso process <> "Single Table or View" AndAlso checkedNames.Count > 0 Then
                     wanted = checkedNames.Contains(table.Name)
                 End If
                 If wanted AndAlso Not ConvBool(TableProperty(table, "IgnoreTable")) Then tables.Add(table)
