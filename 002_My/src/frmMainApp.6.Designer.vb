@@ -690,7 +690,7 @@ Partial Class frmMainApp
         Me.txtGFlagDescription15.Name = "txtGFlagDescription15"
         Me.txtGFlagDescription15.Size = New System.Drawing.Size(226, 35)
         Me.txtGFlagDescription15.TabIndex = 234
-        Me.txtGFlagDescription15.Tag = "Flag15"
+        Me.txtGFlagDescription15.Tag = "GFlag15"
         '
         'txtGFlagLabel15
         '

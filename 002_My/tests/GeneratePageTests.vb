@@ -75,4 +75,18 @@ Public Class GeneratePageTests
         Assert.Equal({"Searchable", "Audited", "def twice(x): return x * 2"}, {form.chkFlag1.Text, form.chkTableFlag1.Text, layoutConfig.PairValues("FunctionCode")(1)})
         Assert.False(form.btnSaveFile.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub GenericFlag15KeepsItsOwnLabelAndDescription()
+        Dim form As frmMainApp = OpenOnPage(3)
+        form.btnNewFile.PerformClick()
+        Assert.Equal("GFlag15", form.txtGFlagLabel15.Text)
+        form.txtFlagDescription15.Text = "field fifteen"
+        form.txtGFlagDescription15.Text = "generic fifteen"
+        Dim file As String = IO.Path.Combine(NewFolder(), "my.dbs")
+        form.SavePageFile(3, file)
+        form.btnNewFile.PerformClick()
+        form.LoadPageFile(3, file)
+        Assert.Equal({"GFlag15", "generic fifteen", "field fifteen", "GFlag15"}, {form.txtGFlagLabel15.Text, form.txtGFlagDescription15.Text, form.txtFlagDescription15.Text, form.chkGFlag15.Text})
+    End Sub
 End Class
