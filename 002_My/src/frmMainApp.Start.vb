@@ -27,6 +27,7 @@ Partial Public Class frmMainApp
         JoinTemplateEditors()
         JoinPageEditors()
         JoinDatabaseEditors()
+        JoinGridLists()
         Dim defaultSettings As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.dbs")
         If IO.File.Exists(defaultSettings) Then
             ShowPageObject(3, Utils.LoadSerializedFile(defaultSettings), defaultSettings)
@@ -34,6 +35,54 @@ Partial Public Class frmMainApp
             ShowPageObject(3, layoutConfig, "")
         End If
         NewPageFile(0)
+    End Sub
+
+    ''' <summary>The list each of the four grids shows and writes its rows into.</summary>
+    Private ReadOnly gridLists As New Dictionary(Of DataGridView, IList)
+
+    ''' <summary>
+    ''' Mono's DataGridView ends the program when a user types a new row into a grid bound to a
+    ''' BindingList, so a list given as a grid's DataSource is taken off it: the grid shows the
+    ''' list's items as its own rows and writes them back into that list as the user edits.
+    ''' </summary>
+    Private Sub JoinGridLists()
+        For Each grid As DataGridView In {dgvConditions, dgvSecConditions, dgvFieldFunctions, dgvPropCustom}
+            AddHandler grid.DataSourceChanged, AddressOf ShowGridList
+            AddHandler grid.CellValueChanged, AddressOf WriteGridList
+            AddHandler grid.UserAddedRow, AddressOf WriteGridList
+            AddHandler grid.UserDeletedRow, AddressOf WriteGridList
+        Next
+    End Sub
+
+    Private Sub ShowGridList(ByVal sender As Object, ByVal e As EventArgs)
+        Dim grid As DataGridView = sender
+        Dim list As IList = TryCast(grid.DataSource, IList)
+        If list Is Nothing Then Exit Sub
+        gridLists.Remove(grid)
+        grid.DataSource = Nothing
+        grid.Rows.Clear()
+        For Each item As Object In list
+            Dim row As New DataGridViewRow With {.Tag = item}
+            row.CreateCells(grid, grid.Columns.Cast(Of DataGridViewColumn).Select(Function(column) CallByName(item, column.DataPropertyName, CallType.Get)).ToArray)
+            grid.Rows.Add(row)
+        Next
+        gridLists(grid) = list
+    End Sub
+
+    ''' <summary>The grid's rows go back into its list in order, a row the user added as a new item.</summary>
+    Private Sub WriteGridList(ByVal sender As Object, ByVal e As EventArgs)
+        Dim grid As DataGridView = sender
+        If Not gridLists.ContainsKey(grid) Then Exit Sub
+        Dim list As IList = gridLists(grid)
+        list.Clear()
+        For Each row As DataGridViewRow In grid.Rows
+            If row.IsNewRow Then Continue For
+            If row.Tag Is Nothing Then row.Tag = Activator.CreateInstance(list.GetType.GetGenericArguments(0))
+            For Each column As DataGridViewColumn In grid.Columns
+                CallByName(row.Tag, column.DataPropertyName, CallType.Let, row.Cells(column.Index).Value)
+            Next
+            list.Add(row.Tag)
+        Next
     End Sub
 
     ''' <summary>Marks the page shown as changed since its file was loaded or saved.</summary>

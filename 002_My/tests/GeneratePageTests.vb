@@ -89,4 +89,20 @@ Public Class GeneratePageTests
         form.LoadPageFile(3, file)
         Assert.Equal({"GFlag15", "generic fifteen", "field fifteen", "GFlag15"}, {form.txtGFlagLabel15.Text, form.txtGFlagDescription15.Text, form.txtFlagDescription15.Text, form.chkGFlag15.Text})
     End Sub
+
+    <Fact>
+    Public Sub FieldFunctionsAndCaptionsTypedIntoTheGridsAreSavedAndShown()
+        Dim form As frmMainApp = OpenOnPage(3)
+        form.btnNewFile.PerformClick()
+        TypeRow(form.dgvFieldFunctions, "Width", "Field", "len(FieldName)", "All")
+        TypeRow(form.dgvPropCustom, "FixedName", "Class name", "FixedName")
+        Assert.True(form.btnSaveFile.Enabled)
+        Dim file As String = IO.Path.Combine(NewFolder(), "my.dbs")
+        form.SavePageFile(3, file)
+        form.btnNewFile.PerformClick()
+        form.LoadPageFile(3, file)
+        Dim typed As PairValue = layoutConfig.FieldFunctions.Single
+        Assert.Equal({"Width", "Field", "len(FieldName)", "All"}, {typed.PropertyID, typed.Type, typed.Value, typed.Custom})
+        Assert.Equal("Class name", form.lblFixedName.Text)
+    End Sub
 End Class

@@ -102,4 +102,22 @@ Public Class TemplatePageTests
         Assert.True(form.btnSaveFile.Enabled)
         Assert.Equal("}", CType(pageObjects(0), LayoutTemplate).MainLevels(0).PostFixTemplate)
     End Sub
+
+    <Fact>
+    Public Sub AConditionTypedIntoTheGridIsSavedAndFiltersTheDetail()
+        Dim form As frmMainApp = OpenOnPage(0)
+        form.btnNewFile.PerformClick()
+        form.btnAddNewItem.PerformClick()
+        form.btnAddNewItem.PerformClick()
+        form.txtDetailTemplate.Text = "<#FieldName#> is text;"
+        TypeRow(form.dgvConditions, "DATA_TYPE", "=", "varchar")
+        TypeRow(form.dgvConditions, "FieldName", "<>", "code")
+        Dim detail As DataType = CType(form.TreeView1.SelectedNode.Tag, DataType)
+        Assert.Equal({"DATA_TYPE = varchar", "FieldName <> code"}, detail.Conditions.Select(Function(row) row.PropertyName & " " & row.Operator & " " & row.Value).ToArray)
+        Assert.True(form.btnSaveFile.Enabled)
+        Dim file As String = IO.Path.Combine(NewFolder(), "my.tld")
+        form.SavePageFile(0, file)
+        Dim saved As LayoutTemplate = CType(Utils.LoadSerializedFile(file), LayoutTemplate)
+        Assert.Equal("name is text;", Generated(saved, {TableOf("t", Col("id"), Col("name", "varchar"), Col("code", "varchar"))}))
+    End Sub
 End Class
