@@ -115,4 +115,45 @@ Public Class DatabasePageTests
         Assert.Equal({"Int64", "String", "Decimal", "DateTime", "Guid", "Boolean"}, {"bigint", "nvarchar", "money", "smalldatetime", "uniqueidentifier", "bit"}.Select(Function(type) sqlServer.GetDataType(type)).ToArray)
         Assert.Equal({"Integer Types", "String Types", "Decimal Type", "Date Types", "Currency Types", ""}, {"tinyint", "ntext", "real", "datetime", "smallmoney", "image"}.Select(Function(type) sqlServer.GetGenericColumnType(type)).ToArray)
     End Sub
+
+    ''' <summary>The SQL Server stand-in (stubs/sqlserver) that run-tests.sh starts on port 11433 over PostgreSQL (sqlserver-setup.sql).</summary>
+    Private Shared Function SqlServerTestServer(ByVal password As String) As DatabaseServer
+        Return New DatabaseServer With {.Name = "127.0.0.1", .DatabaseType = "SQL Server", .Port = "11433", .UserName = "codegen", .Password = password}
+    End Function
+
+    <Fact>
+    Public Sub PopulateReadsASqlServerDatabase()
+        Dim form As frmMainApp = OpenOnPage(1)
+        form.ShowPageObject(3, New ConfigSettings, "")
+        Dim server As DatabaseServer = SqlServerTestServer("codegen")
+        Assert.Contains("codegen_sqlserver", GetDatabaseList(server))
+        Assert.DoesNotContain("postgres", GetDatabaseList(server))
+        PopulateServerObjects(server, New List(Of String) From {"codegen_sqlserver"})
+
+        Dim database As DatabaseStructure = server.Databases("codegen_sqlserver")
+        Assert.Equal({"customer_names", "customers", "orders"}, database.TableLayouts.Keys.OrderBy(Function(key) key).ToArray)
+        Assert.Equal({"True", "False", "dbo"}, {database.TableLayouts("customer_names").Properties("IsView").Value, database.TableLayouts("customers").Properties("IsView").Value, database.TableLayouts("customers").Properties("TableSchema").Value})
+        Dim customers As TableLayout = database.TableLayouts("customers")
+        Assert.Equal({"id", "name", "email", "balance", "since"}, customers.Columns.Select(Function(column) column.Name).ToArray)
+        Dim id As Column = ColumnNamed(customers, "id")
+        Assert.Equal({"True", "True", "Int32", "Int32", "Integer Types", "false"}, {id.IsKey.ToString, id.Values("ISIDENTITY").Value, id.Values("NETDataType").Value, id.BaseDataType, id.GenericType, id.Values("Index").Value})
+        Dim name As Column = ColumnNamed(customers, "name")
+        Assert.Equal({"Full name", "50", "String", "String Types", "False", "false"}, {name.Values("Description").Value, name.Values("Width").Value, name.BaseDataType, name.GenericType, name.Values("IS_NULLABLE").Value, name.Values("ISIDENTITY").Value.ToLower})
+        Assert.Equal("true", ColumnNamed(customers, "email").Values("Index").Value)
+        Assert.Equal({"Decimal", "Decimal Type", "DateTime", "Date Types"}, {ColumnNamed(customers, "balance").Values("NETDataType").Value, ColumnNamed(customers, "balance").GenericType, ColumnNamed(customers, "since").Values("NETDataType").Value, ColumnNamed(customers, "since").GenericType})
+        Assert.Equal({"dbo", "orders", "customer_id", "fk_orders_customer"}, customers.ForeignTables.Single)
+        Dim orders As TableLayout = database.TableLayouts("orders")
+        Assert.Equal({"Int64", "Int64"}, {ColumnNamed(orders, "id").BaseDataType, ColumnNamed(orders, "id").Values("NETDataType").Value})
+        Dim customerId As Column = ColumnNamed(orders, "customer_id")
+        Assert.True(customerId.IsForeignKey)
+        Assert.Equal({"dbo", "customers", "id", "fk_orders_customer"},
+                     {customerId.Values("FKTableSchema").Value, customerId.Values("FKTABLE_NAME").Value, customerId.Values("FTKEY").Value, customerId.Values("FKConstraintName").Value})
+    End Sub
+
+    <Fact>
+    Public Sub AWrongSqlServerPasswordEndsInTheLoginError()
+        Dim refused As Data.SqlClient.SqlException = Assert.Throws(Of Data.SqlClient.SqlException)(Function() GetDatabaseList(SqlServerTestServer("wrong")))
+        Assert.Equal(18456, refused.Number)
+        Assert.StartsWith("Login failed for user 'codegen'.", refused.Message)
+    End Sub
 End Class
