@@ -78,28 +78,19 @@ def read_plp(data, pos):
 
 
 def read_value(data, pos):
-    """One parameter's TYPE_INFO and value: the string, number and bit types SqlClient sends."""
+    """One parameter's TYPE_INFO and value: SqlClient sends strings as nvarchar."""
     kind = data[pos]
-    pos += 1
-    if kind in (0xE7, 0xEF, 0xA7, 0xAF):  # nvarchar, nchar, varchar, char
-        size = struct.unpack_from("<H", data, pos)[0]
-        pos += 7  # max length and collation
-        if size == 0xFFFF:
-            raw, pos = read_plp(data, pos)
-        else:
-            length = struct.unpack_from("<H", data, pos)[0]
-            raw = None if length == 0xFFFF else data[pos + 2:pos + 2 + length]
-            pos += 2 + (0 if length == 0xFFFF else length)
-        return (None if raw is None else raw.decode("utf-16-le" if kind in (0xE7, 0xEF) else "latin-1")), pos
-    if kind in (0x26, 0x68):  # intn, bitn
-        length = data[pos + 1]
-        raw = data[pos + 2:pos + 2 + length]
-        pos += 2 + length
-        if length == 0:
-            return None, pos
-        number = int.from_bytes(raw, "little", signed=kind == 0x26)
-        return (bool(number) if kind == 0x68 else number), pos
-    raise TdsError(8016, "The stand-in takes no parameters of TDS type 0x%02X" % kind)
+    if kind not in (0xE7, 0xEF):
+        raise TdsError(8016, "The stand-in takes no parameters of TDS type 0x%02X" % kind)
+    size = struct.unpack_from("<H", data, pos + 1)[0]
+    pos += 8  # type, max length and collation
+    if size == 0xFFFF:
+        raw, pos = read_plp(data, pos)
+    else:
+        length = struct.unpack_from("<H", data, pos)[0]
+        raw = None if length == 0xFFFF else data[pos + 2:pos + 2 + length]
+        pos += 2 + (0 if raw is None else length)
+    return (None if raw is None else raw.decode("utf-16-le")), pos
 
 
 def skip_headers(data):
@@ -109,18 +100,9 @@ def skip_headers(data):
 def read_rpc(data):
     """The statement and the named values of an sp_executesql call."""
     pos = skip_headers(data)
-    length = struct.unpack_from("<H", data, pos)[0]
-    pos += 2
-    if length == 0xFFFF:
-        proc = struct.unpack_from("<H", data, pos)[0]
-        pos += 2
-    else:
-        name = data[pos:pos + 2 * length].decode("utf-16-le")
-        proc = SP_EXECUTESQL if name.lower().split(".")[-1] == "sp_executesql" else name
-        pos += 2 * length
-    if proc != SP_EXECUTESQL:
-        raise TdsError(2812, "Could not find stored procedure '%s'." % proc)
-    pos += 2  # option flags
+    if struct.unpack_from("<HH", data, pos) != (0xFFFF, SP_EXECUTESQL):
+        raise TdsError(2812, "The stand-in runs no stored procedure but sp_executesql.")
+    pos += 6  # procedure id and option flags
     values = []
     while pos < len(data):
         length = data[pos]
