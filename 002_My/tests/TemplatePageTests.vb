@@ -120,4 +120,22 @@ Public Class TemplatePageTests
         Dim saved As LayoutTemplate = CType(Utils.LoadSerializedFile(file), LayoutTemplate)
         Assert.Equal("name is text;", Generated(saved, {TableOf("t", Col("id"), Col("name", "varchar"), Col("code", "varchar"))}))
     End Sub
+
+    <Fact>
+    Public Sub APropertyDoubleClickedInTheListGoesIntoTheEnteredBoxAtItsSelection()
+        Dim form As frmMainApp = OpenOnPage(0)
+        form.btnNewFile.PerformClick()
+        form.btnAddNewItem2.PerformClick()
+        form.txtRootPreTemplate.Select()
+        Application.DoEvents()
+        form.txtRootPreTemplate.Text = "class Xx : Base"
+        form.txtRootPreTemplate.Select(6, 2)
+        listProperties.lstProperties.SelectedItem = "TableName"
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(listProperties.lstProperties, {EventArgs.Empty})
+        Application.DoEvents()
+        Assert.Equal("class <#TableName#> : Base", form.txtRootPreTemplate.Text)
+        Dim file As String = IO.Path.Combine(NewFolder(), "my.tld")
+        form.SavePageFile(0, file)
+        Assert.Equal("class <#TableName#> : Base", CType(Utils.LoadSerializedFile(file), LayoutTemplate).MainLevels.Last.PrefixTemplate)
+    End Sub
 End Class
