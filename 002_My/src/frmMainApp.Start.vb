@@ -99,7 +99,7 @@ Partial Public Class frmMainApp
     ''' </summary>
     Public Sub RefreshAddDeleteButtons()
         Dim node As TreeNode = If(selectedPage = 0, TreeView1.SelectedNode, If(selectedPage = 1, tvwDatabaseLO.SelectedNode, Nothing))
-        Dim kind As String = If(node Is Nothing, "", node.Name.Split("_"c)(0))
+        Dim kind As String = NodeKind(node)
         btnAddNewItem.Visible = selectedPage <= 1
         btnDeleteItem.Visible = selectedPage <= 1
         btnAddNewItem2.Visible = selectedPage = 0
