@@ -59,8 +59,8 @@ internal static class basMainApp
         if (My.MyProject.Application.CommandLineArgs.Count > 0)
         {
             // Arguments after the parameter file are read as key then value, two at a time,
-            // starting at index 1.
-            for (i = 1; i <= My.MyProject.Application.CommandLineArgs.Count - 1; i += 2)
+            // starting at index 1; a last key without a value is left out.
+            for (i = 1; i < My.MyProject.Application.CommandLineArgs.Count - 1; i += 2)
             {
                 PropertyName = My.MyProject.Application.CommandLineArgs[i];
                 Console.Write(PropertyName + ":  " + My.MyProject.Application.CommandLineArgs[i + 1] + "\r\n");

@@ -36,7 +36,8 @@ public class GenerateTests
         Utils.SaveSerializedFile(Path.Combine(folder, "my.gpr"), parameters);
         Utils.SaveSerializedFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default.dbs"), new ConfigSettings());
 
-        CommandLineTests.RunCommandLine(Path.Combine(folder, "my.gpr"), "OutputDirectory", Path.Combine(folder, "out"));
+        // The last key, without a value, is left out.
+        CommandLineTests.RunCommandLine(Path.Combine(folder, "my.gpr"), "OutputDirectory", Path.Combine(folder, "out"), "AuthorName");
 
         Assert.Equal("class customers:\n    id = 0  # key\n    name = None\n# by Ann\n",
                      File.ReadAllText(Path.Combine(folder, "out", "customers.py")));
