@@ -23,6 +23,8 @@ Public Class MySQLDataSchema
 
 
     Public Overrides Sub PopulateTableInfo()
+        ' The connection of the table read before (CheckIfView's too) is closed before a new one opens.
+        If conn IsNot Nothing Then conn.Close()
         conn = New MySQL.Data.MySqlClient.MySqlConnection
   
         ' The string is rebuilt from the current server, database and credential fields on every
@@ -184,6 +186,8 @@ Public Class MySQLDataSchema
             End If
 
         End While
+        sqlReader.Close()
+        conn.Close()
 
         Return aryDatabases
     End Function
