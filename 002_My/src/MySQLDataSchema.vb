@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 
 ''' <summary>
 ''' MySQL implementation of DataSchema. It reads one table's column types, primary and foreign keys and
-''' column details over a single connection that PopulateTableInfo opens.
+''' column details over a single connection that PopulateTableInfo opens and CheckIfView closes.
 ''' </summary>
 Public Class MySQLDataSchema
     Inherits DataSchema
@@ -23,8 +23,6 @@ Public Class MySQLDataSchema
 
 
     Public Overrides Sub PopulateTableInfo()
-        ' The connection of the table read before (CheckIfView's too) is closed before a new one opens.
-        If conn IsNot Nothing Then conn.Close()
         conn = New MySQL.Data.MySqlClient.MySqlConnection
   
         ' The string is rebuilt from the current server, database and credential fields on every
@@ -261,12 +259,13 @@ Public Class MySQLDataSchema
     End Function
 
 
-    ''' <summary>Marks the table a view when information_schema lists it among the views; uses PopulateTableInfo's connection.</summary>
+    ''' <summary>Marks the table a view when information_schema lists it among the views; uses PopulateTableInfo's connection, then closes it.</summary>
     Public Overrides Sub CheckIfView()
         cmd = New MySqlCommand("SELECT COUNT(*) FROM information_schema.VIEWS WHERE TABLE_SCHEMA=@schema AND TABLE_NAME=@table", conn)
         cmd.Parameters.AddWithValue("@schema", Me.DatabaseName)
         cmd.Parameters.AddWithValue("@table", Me.TableName)
         _IsView = CInt(cmd.ExecuteScalar()) > 0
+        conn.Close()
     End Sub
 
 End Class
