@@ -672,12 +672,12 @@ Partial Class frmMainApp
         Me.tabGenericSettings.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
+        Me.InitializeTemplateAndColumnLayout()
+        Me.InitializeColumnAndDatabaseLayout()
+        Me.InitializeTableAndGenerateLayout()
+        Me.InitializeFlagSettingsLayout()
+        Me.InitializeCodeAndGenericFlagsLayout()
+        Me.InitializeToolbarAndFormLayout()
 
     End Sub
 

@@ -2,7 +2,7 @@ Partial Class frmMainApp
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeToolbarAndFormLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainApp))
         '
         'txtGFlagDescription6
