@@ -31,10 +31,10 @@ Partial Class PopulateOptions
     Me.optAllFields = New System.Windows.Forms.RadioButton()
     Me.optNewFieldsOnly = New System.Windows.Forms.RadioButton()
     Me.grpExecuteTablesScripts = New System.Windows.Forms.GroupBox()
-    Me.RadioButton1 = New System.Windows.Forms.RadioButton()
-    Me.RadioButton2 = New System.Windows.Forms.RadioButton()
-    Me.RadioButton3 = New System.Windows.Forms.RadioButton()
-    Me.RadioButton4 = New System.Windows.Forms.RadioButton()
+    Me.optExistingTablesOnly = New System.Windows.Forms.RadioButton()
+    Me.optNoTables = New System.Windows.Forms.RadioButton()
+    Me.optAllTables = New System.Windows.Forms.RadioButton()
+    Me.optNewTablesOnly = New System.Windows.Forms.RadioButton()
     Me.grpExecuteFieldScripts.SuspendLayout
     Me.grpExecuteTablesScripts.SuspendLayout
     Me.SuspendLayout
@@ -156,10 +156,10 @@ Partial Class PopulateOptions
     '
     'grpExecuteTablesScripts
     '
-    Me.grpExecuteTablesScripts.Controls.Add(Me.RadioButton1)
-    Me.grpExecuteTablesScripts.Controls.Add(Me.RadioButton2)
-    Me.grpExecuteTablesScripts.Controls.Add(Me.RadioButton3)
-    Me.grpExecuteTablesScripts.Controls.Add(Me.RadioButton4)
+    Me.grpExecuteTablesScripts.Controls.Add(Me.optExistingTablesOnly)
+    Me.grpExecuteTablesScripts.Controls.Add(Me.optNoTables)
+    Me.grpExecuteTablesScripts.Controls.Add(Me.optAllTables)
+    Me.grpExecuteTablesScripts.Controls.Add(Me.optNewTablesOnly)
     Me.grpExecuteTablesScripts.Location = New System.Drawing.Point(14, 194)
     Me.grpExecuteTablesScripts.Name = "grpExecuteTablesScripts"
     Me.grpExecuteTablesScripts.Size = New System.Drawing.Size(389, 34)
@@ -168,50 +168,50 @@ Partial Class PopulateOptions
     Me.grpExecuteTablesScripts.Text = "Execute field scripts on"
     Me.grpExecuteTablesScripts.Visible = false
     '
-    'RadioButton1
+    'optExistingTablesOnly
     '
-    Me.RadioButton1.AutoSize = true
-    Me.RadioButton1.Location = New System.Drawing.Point(183, 11)
-    Me.RadioButton1.Name = "RadioButton1"
-    Me.RadioButton1.Size = New System.Drawing.Size(120, 17)
-    Me.RadioButton1.TabIndex = 3
-    Me.RadioButton1.TabStop = true
-    Me.RadioButton1.Text = "Existing Tables Only"
-    Me.RadioButton1.UseVisualStyleBackColor = true
+    Me.optExistingTablesOnly.AutoSize = true
+    Me.optExistingTablesOnly.Location = New System.Drawing.Point(183, 11)
+    Me.optExistingTablesOnly.Name = "optExistingTablesOnly"
+    Me.optExistingTablesOnly.Size = New System.Drawing.Size(120, 17)
+    Me.optExistingTablesOnly.TabIndex = 3
+    Me.optExistingTablesOnly.TabStop = true
+    Me.optExistingTablesOnly.Text = "Existing Tables Only"
+    Me.optExistingTablesOnly.UseVisualStyleBackColor = true
     '
-    'RadioButton2
+    'optNoTables
     '
-    Me.RadioButton2.AutoSize = true
-    Me.RadioButton2.Location = New System.Drawing.Point(306, 11)
-    Me.RadioButton2.Name = "RadioButton2"
-    Me.RadioButton2.Size = New System.Drawing.Size(74, 17)
-    Me.RadioButton2.TabIndex = 2
-    Me.RadioButton2.TabStop = true
-    Me.RadioButton2.Text = "No Tables"
-    Me.RadioButton2.UseVisualStyleBackColor = true
+    Me.optNoTables.AutoSize = true
+    Me.optNoTables.Location = New System.Drawing.Point(306, 11)
+    Me.optNoTables.Name = "optNoTables"
+    Me.optNoTables.Size = New System.Drawing.Size(74, 17)
+    Me.optNoTables.TabIndex = 2
+    Me.optNoTables.TabStop = true
+    Me.optNoTables.Text = "No Tables"
+    Me.optNoTables.UseVisualStyleBackColor = true
     '
-    'RadioButton3
+    'optAllTables
     '
-    Me.RadioButton3.AutoSize = true
-    Me.RadioButton3.Checked = true
-    Me.RadioButton3.Location = New System.Drawing.Point(116, 11)
-    Me.RadioButton3.Name = "RadioButton3"
-    Me.RadioButton3.Size = New System.Drawing.Size(71, 17)
-    Me.RadioButton3.TabIndex = 1
-    Me.RadioButton3.TabStop = true
-    Me.RadioButton3.Text = "All Tables"
-    Me.RadioButton3.UseVisualStyleBackColor = true
+    Me.optAllTables.AutoSize = true
+    Me.optAllTables.Checked = true
+    Me.optAllTables.Location = New System.Drawing.Point(116, 11)
+    Me.optAllTables.Name = "optAllTables"
+    Me.optAllTables.Size = New System.Drawing.Size(71, 17)
+    Me.optAllTables.TabIndex = 1
+    Me.optAllTables.TabStop = true
+    Me.optAllTables.Text = "All Tables"
+    Me.optAllTables.UseVisualStyleBackColor = true
     '
-    'RadioButton4
+    'optNewTablesOnly
     '
-    Me.RadioButton4.AutoSize = true
-    Me.RadioButton4.Location = New System.Drawing.Point(5, 11)
-    Me.RadioButton4.Name = "RadioButton4"
-    Me.RadioButton4.Size = New System.Drawing.Size(109, 17)
-    Me.RadioButton4.TabIndex = 0
-    Me.RadioButton4.TabStop = true
-    Me.RadioButton4.Text = "New Tables  Only"
-    Me.RadioButton4.UseVisualStyleBackColor = true
+    Me.optNewTablesOnly.AutoSize = true
+    Me.optNewTablesOnly.Location = New System.Drawing.Point(5, 11)
+    Me.optNewTablesOnly.Name = "optNewTablesOnly"
+    Me.optNewTablesOnly.Size = New System.Drawing.Size(109, 17)
+    Me.optNewTablesOnly.TabIndex = 0
+    Me.optNewTablesOnly.TabStop = true
+    Me.optNewTablesOnly.Text = "New Tables  Only"
+    Me.optNewTablesOnly.UseVisualStyleBackColor = true
     '
     'PopulateOptions
     '
@@ -250,8 +250,8 @@ End Sub
     Friend WithEvents optNewFieldsOnly As System.Windows.Forms.RadioButton
     Friend WithEvents optExistingFieldsOnly As System.Windows.Forms.RadioButton
     Friend WithEvents grpExecuteTablesScripts As System.Windows.Forms.GroupBox
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optExistingTablesOnly As System.Windows.Forms.RadioButton
+    Friend WithEvents optNoTables As System.Windows.Forms.RadioButton
+    Friend WithEvents optAllTables As System.Windows.Forms.RadioButton
+    Friend WithEvents optNewTablesOnly As System.Windows.Forms.RadioButton
 End Class

@@ -24,7 +24,7 @@ Partial Class frmErrorForm
         Private Sub InitializeComponent()
             Me.txtExceptionDetails = New System.Windows.Forms.TextBox
             Me.txtMessage = New System.Windows.Forms.TextBox
-            Me.Button1 = New System.Windows.Forms.Button
+            Me.cmdClose = New System.Windows.Forms.Button
             Me.SuspendLayout()
             '
             'txtExceptionDetails
@@ -46,21 +46,21 @@ Partial Class frmErrorForm
             Me.txtMessage.Size = New System.Drawing.Size(502, 59)
             Me.txtMessage.TabIndex = 2
             '
-            'Button1
+            'cmdClose
             '
-            Me.Button1.Location = New System.Drawing.Point(207, 396)
-            Me.Button1.Name = "Button1"
-            Me.Button1.Size = New System.Drawing.Size(129, 23)
-            Me.Button1.TabIndex = 0
-            Me.Button1.Text = "Close"
-            Me.Button1.UseVisualStyleBackColor = True
+            Me.cmdClose.Location = New System.Drawing.Point(207, 396)
+            Me.cmdClose.Name = "cmdClose"
+            Me.cmdClose.Size = New System.Drawing.Size(129, 23)
+            Me.cmdClose.TabIndex = 0
+            Me.cmdClose.Text = "Close"
+            Me.cmdClose.UseVisualStyleBackColor = True
             '
             'frmErrorForm
             '
             Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
             Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
             Me.ClientSize = New System.Drawing.Size(549, 423)
-            Me.Controls.Add(Me.Button1)
+            Me.Controls.Add(Me.cmdClose)
             Me.Controls.Add(Me.txtMessage)
             Me.Controls.Add(Me.txtExceptionDetails)
             Me.Name = "frmErrorForm"
@@ -71,5 +71,5 @@ Partial Class frmErrorForm
         End Sub
         Friend WithEvents txtExceptionDetails As System.Windows.Forms.TextBox
         Friend WithEvents txtMessage As System.Windows.Forms.TextBox
-        Friend WithEvents Button1 As System.Windows.Forms.Button
+        Friend WithEvents cmdClose As System.Windows.Forms.Button
 End Class

@@ -358,7 +358,7 @@ Partial Class frmMainApp
         DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.valsgrid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle4
         Me.valsgrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.valsgrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ite, Me.Column1})
+        Me.valsgrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colItem, Me.colValue})
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle5.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -382,19 +382,19 @@ Partial Class frmMainApp
         Me.valsgrid.Size = New System.Drawing.Size(638, 90)
         Me.valsgrid.TabIndex = 115
         '
-        'ite
+        'colItem
         '
-        Me.ite.HeaderText = "Item"
-        Me.ite.MaxInputLength = 100
-        Me.ite.Name = "ite"
-        Me.ite.Width = 150
+        Me.colItem.HeaderText = "Item"
+        Me.colItem.MaxInputLength = 100
+        Me.colItem.Name = "colItem"
+        Me.colItem.Width = 150
         '
-        'Column1
+        'colValue
         '
-        Me.Column1.HeaderText = "Value"
-        Me.Column1.MaxInputLength = 100
-        Me.Column1.Name = "Column1"
-        Me.Column1.Width = 110
+        Me.colValue.HeaderText = "Value"
+        Me.colValue.MaxInputLength = 100
+        Me.colValue.Name = "colValue"
+        Me.colValue.Width = 110
         '
         'chkMultiLine2
         '
@@ -842,7 +842,7 @@ Partial Class frmMainApp
         Me.tabTableTabPage1.Controls.Add(Me.txtMessage2)
         Me.tabTableTabPage1.Controls.Add(Me.chkIgnoreTable)
         Me.tabTableTabPage1.Controls.Add(Me.lblMessage1)
-        Me.tabTableTabPage1.Controls.Add(Me.TextBox3)
+        Me.tabTableTabPage1.Controls.Add(Me.txtTableSchema)
         Me.tabTableTabPage1.Controls.Add(Me.txtMessage1)
         Me.tabTableTabPage1.Controls.Add(Me.txtTableDescription)
         Me.tabTableTabPage1.Controls.Add(Me.Label12)

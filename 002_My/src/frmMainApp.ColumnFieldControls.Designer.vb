@@ -54,7 +54,7 @@ Partial Class frmMainApp
     Friend WithEvents txtCharRows As System.Windows.Forms.TextBox
     Public WithEvents lblCharWidth As System.Windows.Forms.Label
     Friend WithEvents txtCharWidth As System.Windows.Forms.TextBox
-    Friend WithEvents chkFKPopulateLoca As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFKPopulateLocal As System.Windows.Forms.CheckBox
     Public WithEvents lblFKPopulateLocalField As System.Windows.Forms.Label
     Friend WithEvents txtFKPopulateLocalField As System.Windows.Forms.TextBox
     Public WithEvents lblForeignFieldAlias As System.Windows.Forms.Label
@@ -70,8 +70,8 @@ Partial Class frmMainApp
     Public WithEvents lblForeignKey As System.Windows.Forms.Label
     Friend WithEvents txtForeignKey As System.Windows.Forms.TextBox
     Friend WithEvents valsgrid As System.Windows.Forms.DataGridView
-    Friend WithEvents ite As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colItem As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colValue As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents chkFlag10 As System.Windows.Forms.CheckBox
     Friend WithEvents chkFlag9 As System.Windows.Forms.CheckBox
     Friend WithEvents chkFlag8 As System.Windows.Forms.CheckBox

@@ -152,8 +152,8 @@ Partial Public Class frmMainApp
         If options.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         processFieldScripts = If(options.optAllFields.Checked, ProcessScripts.AllItems, If(options.optNewFieldsOnly.Checked, ProcessScripts.NewItemsOnly,
                               If(options.optExistingFieldsOnly.Checked, ProcessScripts.ExistingOnly, ProcessScripts.NoItems)))
-        processTableScripts = If(options.RadioButton3.Checked, ProcessScripts.AllItems, If(options.RadioButton4.Checked, ProcessScripts.NewItemsOnly,
-                              If(options.RadioButton1.Checked, ProcessScripts.ExistingOnly, ProcessScripts.NoItems)))
+        processTableScripts = If(options.optAllTables.Checked, ProcessScripts.AllItems, If(options.optNewTablesOnly.Checked, ProcessScripts.NewItemsOnly,
+                              If(options.optExistingTablesOnly.Checked, ProcessScripts.ExistingOnly, ProcessScripts.NoItems)))
         addEntities = options.chkBuildEntityFields.Checked
         PopulateServerObjects(dbServer, options.lstTableList.CheckedItems.Cast(Of String).ToList)
         FlagDirty()

@@ -7,7 +7,7 @@ Partial Class frmMainApp
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.TreeView1 = New System.Windows.Forms.TreeView
+        Me.tvwTemplateLO = New System.Windows.Forms.TreeView
         Me.ImageList = New System.Windows.Forms.ImageList(Me.components)
         Me.tabLayout = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
@@ -83,7 +83,7 @@ Partial Class frmMainApp
         Me.chkFlag3 = New System.Windows.Forms.CheckBox
         Me.chkFlag2 = New System.Windows.Forms.CheckBox
         Me.chkFlag1 = New System.Windows.Forms.CheckBox
-        Me.chkFKPopulateLoca = New System.Windows.Forms.CheckBox
+        Me.chkFKPopulateLocal = New System.Windows.Forms.CheckBox
         Me.lblFKPopulateLocalField = New System.Windows.Forms.Label
         Me.txtFKPopulateLocalField = New System.Windows.Forms.TextBox
         Me.lblForeignFieldAlias = New System.Windows.Forms.Label
@@ -183,8 +183,8 @@ Partial Class frmMainApp
         Me.txtCustom3 = New System.Windows.Forms.TextBox
         Me.txtCustom1 = New System.Windows.Forms.TextBox
         Me.valsgrid = New System.Windows.Forms.DataGridView
-        Me.ite = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.colItem = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.colValue = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.chkMultiLine2 = New System.Windows.Forms.CheckBox
         Me.chkMultiLine3 = New System.Windows.Forms.CheckBox
         Me.chkMultiLine = New System.Windows.Forms.CheckBox
@@ -269,7 +269,7 @@ Partial Class frmMainApp
         Me.txtMessage2 = New System.Windows.Forms.TextBox
         Me.chkIgnoreTable = New System.Windows.Forms.CheckBox
         Me.lblMessage1 = New System.Windows.Forms.Label
-        Me.TextBox3 = New System.Windows.Forms.TextBox
+        Me.txtTableSchema = New System.Windows.Forms.TextBox
         Me.txtMessage1 = New System.Windows.Forms.TextBox
         Me.txtTableDescription = New System.Windows.Forms.TextBox
         Me.Label12 = New System.Windows.Forms.Label

@@ -51,7 +51,7 @@ Partial Class frmMainApp
     Friend WithEvents lblProperties As System.Windows.Forms.Label
     Friend WithEvents chkBuildSingleFile As System.Windows.Forms.CheckBox
     Public WithEvents Label146 As System.Windows.Forms.Label
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTableSchema As System.Windows.Forms.TextBox
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents Label147 As System.Windows.Forms.Label
     Friend WithEvents dgvPropCustom As System.Windows.Forms.DataGridView

@@ -196,14 +196,14 @@ Partial Public Class frmMainApp
         datagridview.Columns.Add(control)
     End Sub
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
-        Dim controlNode As TreeNode = Me.TreeView1.SelectedNode
+    Private Sub tvwTemplateLO_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvwTemplateLO.AfterSelect
+        Dim controlNode As TreeNode = Me.tvwTemplateLO.SelectedNode
         Dim templateNode As New C3I.CodegenTools.SectionTemplate
-        Dim lidirty As Boolean
+        Dim wasDirty As Boolean
 
         ' This is read before any field is loaded, so the check at the end can tell whether the
         ' page was clean before this selection.
-        lidirty = idDirty(selectedPage)
+        wasDirty = idDirty(selectedPage)
 
         selectedLevel = controlNode.Level
 
@@ -275,7 +275,7 @@ Partial Public Class frmMainApp
         End If
 
         'preserve saved state of save button and idDirty flag
-        If btnSaveFile.Enabled = True And lidirty = False Then
+        If btnSaveFile.Enabled = True And wasDirty = False Then
 
             btnSaveFile.Enabled = False
             idDirty(selectedPage) = False
@@ -335,18 +335,18 @@ Partial Public Class frmMainApp
             End If
         Next
         Dim checkedTables As String = ""
-        For Each decaItem As String In clbTables.CheckedItems
+        For Each checkedTable As String In clbTables.CheckedItems
             ' Tables are joined with a trailing pipe, e.g. "Orders|Customers|". When nothing is
             ' checked, the result is "".
-            checkedTables = checkedTables & decaItem & "|"
+            checkedTables = checkedTables & checkedTable & "|"
         Next
         tgenerateParameters.Values("CheckedItems") = checkedTables
 
 
     End Sub
 
-    Private Sub DeletecmdAddDataType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim controlNode As TreeNode = Me.TreeView1.SelectedNode
+    Private Sub AddDataType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim controlNode As TreeNode = Me.tvwTemplateLO.SelectedNode
         Dim nodeNew As New TreeNode
         Dim templateNode As New C3I.CodegenTools.SectionTemplate
         Dim detailNode As New C3I.CodegenTools.DataType
@@ -356,7 +356,7 @@ Partial Public Class frmMainApp
         detailNode.Description = "New type"
         nodeNew.Tag = detailNode
         nodeNew.Text = "New Datatype"
-        ' The "det_" prefix makes TreeView1_AfterSelect open this node in the detail panel.
+        ' The "det_" prefix makes tvwTemplateLO_AfterSelect open this node in the detail panel.
         nodeNew.Name = "det_New datatype"
         controlNode.Nodes.Add(nodeNew)
 

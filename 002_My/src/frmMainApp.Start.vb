@@ -98,7 +98,7 @@ Partial Public Class frmMainApp
     ''' field and a virtual field goes.
     ''' </summary>
     Public Sub RefreshAddDeleteButtons()
-        Dim node As TreeNode = If(selectedPage = 0, TreeView1.SelectedNode, If(selectedPage = 1, tvwDatabaseLO.SelectedNode, Nothing))
+        Dim node As TreeNode = If(selectedPage = 0, tvwTemplateLO.SelectedNode, If(selectedPage = 1, tvwDatabaseLO.SelectedNode, Nothing))
         Dim kind As String = NodeKind(node)
         btnAddNewItem.Visible = selectedPage <= 1
         btnDeleteItem.Visible = selectedPage <= 1
@@ -106,7 +106,7 @@ Partial Public Class frmMainApp
         btnGeneratePopulate.Visible = selectedPage = 1 Or selectedPage = 2
         btnGeneratePopulate.Text = If(selectedPage = 1, "Populate", "Generate")
         btnAddNewItem.Enabled = If(selectedPage = 0, kind = "root" Or kind = "sec", kind = "tl")
-        btnDeleteItem.Enabled = If(selectedPage = 0, kind = "sec" Or kind = "det" Or (kind = "root" And TreeView1.Nodes.Count > 1),
+        btnDeleteItem.Enabled = If(selectedPage = 0, kind = "sec" Or kind = "det" Or (kind = "root" And tvwTemplateLO.Nodes.Count > 1),
                                    kind = "col" AndAlso CType(node.Tag, Column).IsVirtualField)
     End Sub
 End Class

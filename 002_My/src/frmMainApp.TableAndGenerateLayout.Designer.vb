@@ -83,14 +83,14 @@ Partial Class frmMainApp
         Me.lblMessage1.TabIndex = 74
         Me.lblMessage1.Text = "Message 1"
         '
-        'TextBox3
+        'txtTableSchema
         '
-        Me.TextBox3.BackColor = System.Drawing.SystemColors.Window
-        Me.TextBox3.Location = New System.Drawing.Point(447, 28)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(136, 20)
-        Me.TextBox3.TabIndex = 83
-        Me.TextBox3.Tag = "TableSchema"
+        Me.txtTableSchema.BackColor = System.Drawing.SystemColors.Window
+        Me.txtTableSchema.Location = New System.Drawing.Point(447, 28)
+        Me.txtTableSchema.Name = "txtTableSchema"
+        Me.txtTableSchema.Size = New System.Drawing.Size(136, 20)
+        Me.txtTableSchema.TabIndex = 83
+        Me.txtTableSchema.Tag = "TableSchema"
         '
         'txtMessage1
         '

@@ -33,7 +33,7 @@ Partial Public Class frmMainApp
 
     Private Sub TemplateFieldChanged(ByVal sender As Object, ByVal e As EventArgs)
         Dim box As Control = CType(sender, Control)
-        Dim node As TreeNode = TreeView1.SelectedNode
+        Dim node As TreeNode = tvwTemplateLO.SelectedNode
         Dim panelOfNode As Control = Nothing
         Select Case NodeKind(node)
             Case "root" : panelOfNode = pnlRoot
@@ -60,7 +60,7 @@ Partial Public Class frmMainApp
 
     Private Sub DetailComboChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboDataTypes.SelectedIndexChanged,
             cboFieldType.SelectedIndexChanged, cboLevel.SelectedIndexChanged, cboNextStep.SelectedIndexChanged
-        Dim node As TreeNode = TreeView1.SelectedNode
+        Dim node As TreeNode = tvwTemplateLO.SelectedNode
         If NodeKind(node) <> "det" Then Exit Sub
         Dim detail As DataType = CType(node.Tag, DataType)
         If sender Is cboDataTypes Then detail.Type = cboDataTypes.Text
@@ -83,16 +83,16 @@ Partial Public Class frmMainApp
 
     Private Sub btnAddNewItem2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddNewItem2.Click
         Dim mainLevel As New MainLevelTemplate With {.LayoutName = "New Root Level"}
-        CType(TreeView1.Tag, LayoutTemplate).MainLevels.Add(mainLevel)
-        Dim node As TreeNode = TreeView1.Nodes.Add("root_" & mainLevel.LayoutName, mainLevel.LayoutName, "templatelayout", "templatelayout")
+        CType(tvwTemplateLO.Tag, LayoutTemplate).MainLevels.Add(mainLevel)
+        Dim node As TreeNode = tvwTemplateLO.Nodes.Add("root_" & mainLevel.LayoutName, mainLevel.LayoutName, "templatelayout", "templatelayout")
         node.Tag = mainLevel
-        TreeView1.SelectedNode = node
+        tvwTemplateLO.SelectedNode = node
         FlagDirty()
     End Sub
 
     ''' <summary>A new section under a root level, or a new data type under a section.</summary>
     Private Sub AddTemplateItem()
-        Dim node As TreeNode = TreeView1.SelectedNode
+        Dim node As TreeNode = tvwTemplateLO.SelectedNode
         Dim added As TreeNode
         Select Case NodeKind(node)
             Case "root"
@@ -101,7 +101,7 @@ Partial Public Class frmMainApp
                 added = node.Nodes.Add("sec_" & section.Description, section.Description, "section", "section")
                 added.Tag = section
             Case "sec"
-                DeletecmdAddDataType_Click(btnAddNewItem, EventArgs.Empty)
+                AddDataType_Click(btnAddNewItem, EventArgs.Empty)
                 added = node.Nodes(node.Nodes.Count - 1)
                 added.ImageKey = "script"
                 added.SelectedImageKey = "script"
@@ -109,21 +109,21 @@ Partial Public Class frmMainApp
             Case Else
                 Exit Sub
         End Select
-        TreeView1.SelectedNode = added
+        tvwTemplateLO.SelectedNode = added
         FlagDirty()
     End Sub
 
     ''' <summary>Removes the selected section or data type, or a root level when another remains.</summary>
     Private Sub DeleteTemplateItem()
-        Dim node As TreeNode = TreeView1.SelectedNode
+        Dim node As TreeNode = tvwTemplateLO.SelectedNode
         Select Case NodeKind(node)
             Case "sec"
                 CType(node.Parent.Tag, MainLevelTemplate).Sections.Remove(CType(node.Tag, SectionTemplate))
             Case "det"
                 CType(node.Parent.Tag, SectionTemplate).DataTypes.Remove(CType(node.Tag, DataType))
             Case "root"
-                If TreeView1.Nodes.Count < 2 Then Exit Sub
-                CType(TreeView1.Tag, LayoutTemplate).MainLevels.Remove(CType(node.Tag, MainLevelTemplate))
+                If tvwTemplateLO.Nodes.Count < 2 Then Exit Sub
+                CType(tvwTemplateLO.Tag, LayoutTemplate).MainLevels.Remove(CType(node.Tag, MainLevelTemplate))
             Case Else
                 Exit Sub
         End Select

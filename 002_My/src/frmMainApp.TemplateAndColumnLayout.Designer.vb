@@ -58,16 +58,16 @@ Partial Class frmMainApp
         lblControlTypeCaption.Tag = ""
         lblControlTypeCaption.Text = "Control Type"
         '
-        'TreeView1
+        'tvwTemplateLO
         '
-        Me.TreeView1.AllowDrop = True
-        Me.TreeView1.ImageIndex = 0
-        Me.TreeView1.ImageList = Me.ImageList
-        Me.TreeView1.Location = New System.Drawing.Point(5, 14)
-        Me.TreeView1.Name = "TreeView1"
-        Me.TreeView1.SelectedImageIndex = 5
-        Me.TreeView1.Size = New System.Drawing.Size(257, 378)
-        Me.TreeView1.TabIndex = 0
+        Me.tvwTemplateLO.AllowDrop = True
+        Me.tvwTemplateLO.ImageIndex = 0
+        Me.tvwTemplateLO.ImageList = Me.ImageList
+        Me.tvwTemplateLO.Location = New System.Drawing.Point(5, 14)
+        Me.tvwTemplateLO.Name = "tvwTemplateLO"
+        Me.tvwTemplateLO.SelectedImageIndex = 5
+        Me.tvwTemplateLO.Size = New System.Drawing.Size(257, 378)
+        Me.tvwTemplateLO.TabIndex = 0
         '
         'ImageList
         '
@@ -105,7 +105,7 @@ Partial Class frmMainApp
         Me.TabPage1.Controls.Add(Me.pnlDetail)
         Me.TabPage1.Controls.Add(Me.SectionsPanel)
         Me.TabPage1.Controls.Add(Me.pnlRoot)
-        Me.TabPage1.Controls.Add(Me.TreeView1)
+        Me.TabPage1.Controls.Add(Me.tvwTemplateLO)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
@@ -606,7 +606,7 @@ Partial Class frmMainApp
         Me.tabColumnInfo.Controls.Add(Me.chkFlag3)
         Me.tabColumnInfo.Controls.Add(Me.chkFlag2)
         Me.tabColumnInfo.Controls.Add(Me.chkFlag1)
-        Me.tabColumnInfo.Controls.Add(Me.chkFKPopulateLoca)
+        Me.tabColumnInfo.Controls.Add(Me.chkFKPopulateLocal)
         Me.tabColumnInfo.Controls.Add(Me.lblFKPopulateLocalField)
         Me.tabColumnInfo.Controls.Add(Me.txtFKPopulateLocalField)
         Me.tabColumnInfo.Controls.Add(Me.lblForeignFieldAlias)
@@ -1004,16 +1004,16 @@ Partial Class frmMainApp
         Me.chkFlag1.Text = "Flag 1"
         Me.chkFlag1.UseVisualStyleBackColor = True
         '
-        'chkFKPopulateLoca
+        'chkFKPopulateLocal
         '
-        Me.chkFKPopulateLoca.AutoSize = True
-        Me.chkFKPopulateLoca.Location = New System.Drawing.Point(7, 429)
-        Me.chkFKPopulateLoca.Name = "chkFKPopulateLoca"
-        Me.chkFKPopulateLoca.Size = New System.Drawing.Size(121, 17)
-        Me.chkFKPopulateLoca.TabIndex = 74
-        Me.chkFKPopulateLoca.Tag = "FKPopulateLocal"
-        Me.chkFKPopulateLoca.Text = "Populate local field?"
-        Me.chkFKPopulateLoca.UseVisualStyleBackColor = True
+        Me.chkFKPopulateLocal.AutoSize = True
+        Me.chkFKPopulateLocal.Location = New System.Drawing.Point(7, 429)
+        Me.chkFKPopulateLocal.Name = "chkFKPopulateLocal"
+        Me.chkFKPopulateLocal.Size = New System.Drawing.Size(121, 17)
+        Me.chkFKPopulateLocal.TabIndex = 74
+        Me.chkFKPopulateLocal.Tag = "FKPopulateLocal"
+        Me.chkFKPopulateLocal.Text = "Populate local field?"
+        Me.chkFKPopulateLocal.UseVisualStyleBackColor = True
         '
         'lblFKPopulateLocalField
         '

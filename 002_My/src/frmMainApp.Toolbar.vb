@@ -81,7 +81,7 @@ Partial Public Class frmMainApp
         showingPage = True
         Select Case page
             Case 0
-                CreateTreeView(TreeView1, item)
+                CreateTreeView(tvwTemplateLO, item)
             Case 1
                 dbServer = item
                 CreateDBLayoutTreeView(tvwDatabaseLO, dbServer)

@@ -19,7 +19,7 @@ Partial Public Class frmMainApp
     ''' and hooks them to the new one. Setting the field to Nothing leaves the handlers attached to
     ''' no control.
     ''' </summary>
-    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents tvwTemplateLO As System.Windows.Forms.TreeView
     ''' <summary>
     ''' The X-suffixed toolbar buttons are separate objects from btnNewFile, btnLoadFile,
     ''' btnSaveFile, btnAddNewItem, btnDeleteItem and btnGeneratePopulate further down. A Handles

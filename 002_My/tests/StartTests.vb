@@ -15,7 +15,7 @@ Public Class StartTests
             Assert.Equal({"Template Layout", "Database Layout", "Generate Output", "DB Layout Settings"},
                          form.tabLayout.TabPages.Cast(Of TabPage).Select(Function(page) page.Text).ToArray)
             Assert.Equal("Shipped", form.chkFlag1.Text)
-            Assert.Equal("Root Level", form.TreeView1.Nodes(0).Text)
+            Assert.Equal("Root Level", form.tvwTemplateLO.Nodes(0).Text)
             Assert.IsType(Of LayoutTemplate)(pageObjects(0))
             Assert.Equal(3, form.dgvConditions.Columns.Count)
             form.Close()

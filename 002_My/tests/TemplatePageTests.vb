@@ -9,12 +9,12 @@ Public Class TemplatePageTests
         form.btnAddNewItem.PerformClick()
         form.txtDescription.Text = "Fields"
         form.txtSectionDetail.Text = "<#FieldName#>"
-        Dim section As TreeNode = form.TreeView1.SelectedNode
+        Dim section As TreeNode = form.tvwTemplateLO.SelectedNode
         form.btnAddNewItem.PerformClick()
         form.txtDetailType.Text = "Keys"
         form.cboFieldType.SelectedItem = "Primary keys only"
         form.cboNextStep.SelectedIndex = 2
-        form.TreeView1.SelectedNode = section
+        form.tvwTemplateLO.SelectedNode = section
         form.btnAddNewItem.PerformClick()
         form.cboLevel.SelectedItem = "1"
         form.chkIsEmpty.Checked = True
@@ -24,18 +24,18 @@ Public Class TemplatePageTests
         Assert.False(form.btnSaveFile.Enabled)
 
         form.btnNewFile.PerformClick()
-        Assert.Equal(1, form.TreeView1.Nodes.Count)
+        Assert.Equal(1, form.tvwTemplateLO.Nodes.Count)
         form.LoadPageFile(0, file)
-        Dim root As TreeNode = NodeNamed(form.TreeView1.Nodes, "Classes")
+        Dim root As TreeNode = NodeNamed(form.tvwTemplateLO.Nodes, "Classes")
         Dim fields As TreeNode = NodeNamed(root.Nodes, "Fields")
         Assert.Equal({"Keys", "New type"}, fields.Nodes.Cast(Of TreeNode).Select(Function(node) node.Text).ToArray)
         Dim keys As DataType = CType(fields.Nodes(0).Tag, DataType)
         Assert.Equal({"Primary keys only", "2"}, {keys.FieldType, keys.NextStep.ToString})
         Dim second As DataType = CType(fields.Nodes(1).Tag, DataType)
         Assert.Equal({"1", "True"}, {second.Level.ToString, second.EmptyField.ToString})
-        form.TreeView1.SelectedNode = root
+        form.tvwTemplateLO.SelectedNode = root
         Assert.Equal("class <#TableName#>", form.txtRootPreTemplate.Text)
-        form.TreeView1.SelectedNode = fields
+        form.tvwTemplateLO.SelectedNode = fields
         Assert.Equal("<#FieldName#>", form.txtSectionDetail.Text)
         Assert.False(form.btnSaveFile.Enabled)
         Assert.Equal("YAC Gen - " & file, form.Text)
@@ -46,27 +46,27 @@ Public Class TemplatePageTests
         Dim form As frmMainApp = OpenOnPage(0)
         form.btnNewFile.PerformClick()
         Dim layout As LayoutTemplate = CType(pageObjects(0), LayoutTemplate)
-        Dim root As TreeNode = form.TreeView1.Nodes(0)
+        Dim root As TreeNode = form.tvwTemplateLO.Nodes(0)
         Assert.False(form.btnDeleteItem.Enabled)
         form.btnAddNewItem.PerformClick()
-        Dim section As TreeNode = form.TreeView1.SelectedNode
+        Dim section As TreeNode = form.tvwTemplateLO.SelectedNode
         Assert.Equal("section", section.ImageKey)
         form.btnAddNewItem.PerformClick()
-        Dim detail As TreeNode = form.TreeView1.SelectedNode
+        Dim detail As TreeNode = form.tvwTemplateLO.SelectedNode
         Assert.Same(detail.Tag, layout.MainLevels(0).Sections(0).DataTypes.Single)
         Assert.False(form.btnAddNewItem.Enabled)
 
         form.btnDeleteItem.PerformClick()
         Assert.Empty(layout.MainLevels(0).Sections(0).DataTypes)
         Assert.Equal(0, section.Nodes.Count)
-        form.TreeView1.SelectedNode = section
+        form.tvwTemplateLO.SelectedNode = section
         form.btnDeleteItem.PerformClick()
         Assert.Empty(layout.MainLevels(0).Sections)
 
         form.btnAddNewItem2.PerformClick()
         Assert.Equal(2, layout.MainLevels.Count)
         form.btnDeleteItem.PerformClick()
-        form.TreeView1.SelectedNode = root
+        form.tvwTemplateLO.SelectedNode = root
         Assert.False(form.btnDeleteItem.Enabled)
         Assert.Equal(1, layout.MainLevels.Count)
     End Sub
@@ -80,7 +80,7 @@ Public Class TemplatePageTests
         Dim form As frmMainApp = OpenOnPage(0)
         form.LoadPageFile(0, file)
         Assert.Equal(2, CType(pageObjects(0), LayoutTemplate).Version)
-        Assert.Equal("Body", NodeNamed(form.TreeView1.Nodes, "Old").Nodes(0).Text)
+        Assert.Equal("Body", NodeNamed(form.tvwTemplateLO.Nodes, "Old").Nodes(0).Text)
         Assert.Equal("{", form.txtRootPreTemplate.Text)
     End Sub
 
@@ -91,7 +91,7 @@ Public Class TemplatePageTests
         form.btnAddNewItem.PerformClick()
         form.btnNewFile.PerformClick()
         Assert.False(form.btnSaveFile.Enabled)
-        form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
+        form.tvwTemplateLO.SelectedNode = form.tvwTemplateLO.Nodes(0)
         form.txtRootPostTemplate.Text = "}"
         Assert.True(form.btnSaveFile.Enabled)
         form.tabLayout.SelectedIndex = 2
@@ -112,7 +112,7 @@ Public Class TemplatePageTests
         form.txtDetailTemplate.Text = "<#FieldName#> is text;"
         TypeRow(form.dgvConditions, "DATA_TYPE", "=", "varchar")
         TypeRow(form.dgvConditions, "FieldName", "<>", "code")
-        Dim detail As DataType = CType(form.TreeView1.SelectedNode.Tag, DataType)
+        Dim detail As DataType = CType(form.tvwTemplateLO.SelectedNode.Tag, DataType)
         Assert.Equal({"DATA_TYPE = varchar", "FieldName <> code"}, detail.Conditions.Select(Function(row) row.PropertyName & " " & row.Operator & " " & row.Value).ToArray)
         Assert.True(form.btnSaveFile.Enabled)
         Dim file As String = IO.Path.Combine(NewFolder(), "my.tld")

@@ -73,8 +73,8 @@ Namespace C3I.CodegenTools
         ''' </summary>
         Public Sub SetColumnGlobals(ByVal engine As PythonEngine, ByVal column As Column)
             ' Now add in python common script vars
-            For Each item2 As KeyValuePair(Of String, PropertyValue) In column.Values
-                engine.Globals(item2.Key) = GetValue(column.Values, item2.Key)
+            For Each item As KeyValuePair(Of String, PropertyValue) In column.Values
+                engine.Globals(item.Key) = GetValue(column.Values, item.Key)
             Next
             engine.Globals("column") = column
             engine.Globals("IsPrimaryKey") = column.IsKey
