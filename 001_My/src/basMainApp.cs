@@ -7,7 +7,7 @@ internal static class basMainApp
     [STAThread]
     public static void Main()
     {
-        GenerateParameters g = default(GenerateParameters);
+        GenerateParameters g = null;
         string PropertyName;
         int i;
 
@@ -24,7 +24,7 @@ internal static class basMainApp
         FileName = My.MyProject.Application.CommandLineArgs[0];
 
         if (My.MyProject.Computer.FileSystem.FileExists(FileName))
-            g = (GenerateParameters)(object)Utils.LoadSerializedFile(FileName);
+            g = (GenerateParameters)Utils.LoadSerializedFile(FileName);
         else
         {
             // The process exits with code 0 here, the same as a successful run.
@@ -36,8 +36,7 @@ internal static class basMainApp
         if (My.MyProject.Computer.FileSystem.FileExists(My.MyProject.Application.Info.DirectoryPath + "\\default.dbs"))
         {
             // default.dbs is looked up in the program's own directory, not the working directory.
-            object obj = Utils.LoadSerializedFile(My.MyProject.Application.Info.DirectoryPath + "\\default.dbs");
-            Config = (ConfigSettings)obj;
+            Config = (ConfigSettings)Utils.LoadSerializedFile(My.MyProject.Application.Info.DirectoryPath + "\\default.dbs");
         }
         else
         {
@@ -76,12 +75,12 @@ internal static class basMainApp
             Code.LoadDatabaseStructure("");
             Code.GenerateOutput();
         }
-        catch (CodeGenException Exception)
+        catch (CodeGenException CodeGenEx)
         {
             Console.WriteLine("****************Error************");
-            Console.WriteLine(Exception.Message);
-            Console.WriteLine("Source " + (Exception.InnerException != null ? Exception.InnerException.Source : ""));
-            Console.WriteLine("Source " + Exception.Source);
+            Console.WriteLine(CodeGenEx.Message);
+            Console.WriteLine("Source " + (CodeGenEx.InnerException != null ? CodeGenEx.InnerException.Source : ""));
+            Console.WriteLine("Source " + CodeGenEx.Source);
         }
         catch (Exception GenEx)
         {

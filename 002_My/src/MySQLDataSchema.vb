@@ -23,7 +23,7 @@ Public Class MySQLDataSchema
 
 
     Public Overrides Sub PopulateTableInfo()
-        conn = New MySQL.Data.MySqlClient.MySqlConnection
+        conn = New MySqlConnection
   
         ' The string is rebuilt from the current server, database and credential fields on every
         ' call, so changes made since the last call take effect here.
@@ -158,7 +158,6 @@ Public Class MySQLDataSchema
         Dim conn As New MySqlConnection
         Dim sqlReader As MySqlDataReader = Nothing
         Dim aryDatabases As New List(Of String)
-        Dim progBar As New frmProgressBar
 
         conn.ConnectionString = Me.ConnectionString
 
@@ -170,7 +169,6 @@ Public Class MySQLDataSchema
 
         End Try
 
-        Dim ncount As Integer = 0
         aryDatabases.Clear()
         ' If opening or querying fails, the reader stays Nothing and an empty list is returned.
         If sqlReader Is Nothing Then Return aryDatabases
@@ -179,7 +177,6 @@ Public Class MySQLDataSchema
 
             ' The information_schema and mysql system databases are left out of the list.
             If item <> "information_schema" And item <> "mysql" Then
-                ncount += 1
                 aryDatabases.Add(item)
             End If
 

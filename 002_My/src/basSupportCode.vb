@@ -73,7 +73,7 @@ Module basSupportCode
                 Dim strNodeImage As String
                 Dim tableLayout As TableLayout = table.Value
                 ' Tables flagged IsView = "True" show the view icon.
-                strNodeImage = CType(IIf(tableLayout.Properties.ContainsKey("IsView") AndAlso tableLayout.Properties("IsView").Value = "True", "view", "table"), String)
+                strNodeImage = If(tableLayout.Properties.ContainsKey("IsView") AndAlso tableLayout.Properties("IsView").Value = "True", "view", "table")
                 cNode = node.Nodes.Add("tl_" + tableLayout.Name, tableLayout.Name, strNodeImage, strNodeImage)
                 cNode.Tag = tableLayout
                 With tableLayout
@@ -100,9 +100,7 @@ Module basSupportCode
                                 node2.ImageKey = "field"
                                 node2.SelectedImageKey = "field"
                             End If
-                            Dim p As Integer
-
-                            p = cNode.Nodes.Add(node2)
+                            cNode.Nodes.Add(node2)
 
                         Next
                     End If
@@ -121,7 +119,6 @@ Module basSupportCode
         Dim node As TreeNode
         Dim sectNode As TreeNode
         Dim detNode As TreeNode
-        Dim p, q, r As Integer
         Dim secCount As Integer
         Dim detCount As Integer
 
@@ -137,7 +134,6 @@ Module basSupportCode
             treeView.Tag = layout
             For Each mainLevel In layout.MainLevels
 
-                node = New TreeNode
                 node = treeView.Nodes.Add("root_" + mainLevel.LayoutName, mainLevel.LayoutName,
                                           "templatelayout", "templatelayout")
                 node.Tag = mainLevel
@@ -160,7 +156,7 @@ Module basSupportCode
                                 detNode.Tag = .DataTypes(detCount)
                                 detNode.ImageKey = "script"
                                 detNode.SelectedImageKey = "script"
-                                p = sectNode.Nodes.Add(detNode)
+                                sectNode.Nodes.Add(detNode)
                             Next
                         End If
                     End With
@@ -189,7 +185,7 @@ Module basSupportCode
                             detNode.Tag = .DataTypes(detCount)
                             detNode.ImageKey = "script"
                             detNode.SelectedImageKey = "script"
-                            p = sectNode.Nodes.Add(detNode)
+                            sectNode.Nodes.Add(detNode)
                         Next
                     End If
                 End With
@@ -478,7 +474,6 @@ Module basSupportCode
 
     Public Function PopulateTable(ByVal strTable As String, ByVal tableSchema As String, ByVal tableLayout As TableLayout) As TableLayout
         Dim strCurrentColumn As String
-        Dim strFields As String = ""
         Dim columnList As New Dictionary(Of String, String)
         Dim newColumns As New List(Of Dictionary(Of String, String))
         Dim colVals As Dictionary(Of String, String)

@@ -7,8 +7,7 @@ Partial Public Class frmMainApp
     Inherits System.Windows.Forms.Form
 
     Public Sub LoadConfigSettingsFlags()
-        Dim flagControl As New Control
-        Dim toolTipper As New ToolTip
+        Dim flagControl As Control
 
         For Each flagControl In tabFieldSettings.Controls
             If Not flagControl.Tag Is Nothing Then
@@ -89,7 +88,7 @@ Partial Public Class frmMainApp
     End Sub
 
     Public Sub LoadFlagsWithConfigSettings()
-        Dim flagControl As New Control
+        Dim flagControl As Control
         Dim toolTipper As New ToolTip
 
         For Each flagControl In tabColumnInfo.Controls
@@ -146,7 +145,7 @@ Partial Public Class frmMainApp
 
 
     Public Sub PopulateToolTips(ByVal controlPanel As Control, ByVal addControls As Boolean)
-        Dim flagControl As New Control
+        Dim flagControl As Control
         Dim toolTipper As New ToolTip
         ' Column 0 of dgvPropCustom must be the combo column; property tags are added to its list
         ' below.
@@ -175,7 +174,6 @@ Partial Public Class frmMainApp
     ''' get a Name and DataPropertyName, and only combo columns are filled with values.
     ''' </summary>
     Public Sub AddColumn(ByVal name As String, ByVal datagridview As DataGridView, ByVal control As Object, ByVal values As String(), ByVal Width As Integer, ByVal headerText As String)
-        Dim cmb As New DataGridViewComboBoxColumn
         control.Width = Width
         control.HeaderText = headerText
 
@@ -198,7 +196,7 @@ Partial Public Class frmMainApp
 
     Private Sub tvwTemplateLO_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvwTemplateLO.AfterSelect
         Dim controlNode As TreeNode = Me.tvwTemplateLO.SelectedNode
-        Dim templateNode As New C3I.CodegenTools.SectionTemplate
+        Dim templateNode As C3I.CodegenTools.SectionTemplate
         Dim wasDirty As Boolean
 
         ' This is read before any field is loaded, so the check at the end can tell whether the
@@ -285,7 +283,7 @@ Partial Public Class frmMainApp
     End Sub
 
     Public Sub PopulateGenericFields()
-        Dim dataControl As New Control
+        Dim dataControl As Control
         Dim flagsCheckbox As CheckBox
 
 
@@ -318,7 +316,7 @@ Partial Public Class frmMainApp
     End Sub
 
     Public Sub UpdateGenericFieldsWithFormValues()
-        Dim dataControl As New Control
+        Dim dataControl As Control
         Dim flagsCheckbox As CheckBox
 
         For Each dataControl In tabGenericSettings1.Controls
@@ -348,7 +346,7 @@ Partial Public Class frmMainApp
     Private Sub AddDataType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim controlNode As TreeNode = Me.tvwTemplateLO.SelectedNode
         Dim nodeNew As New TreeNode
-        Dim templateNode As New C3I.CodegenTools.SectionTemplate
+        Dim templateNode As C3I.CodegenTools.SectionTemplate
         Dim detailNode As New C3I.CodegenTools.DataType
         ' The selected node must be a section node whose Tag converts to SectionTemplate;
         ' otherwise this assignment throws.
