@@ -236,8 +236,7 @@ Module basSupportCode
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
 
         CreateDBLayoutTreeView(frmMainApp.tvwDatabaseLO, dbServer)
-        ' Slot 1 of pageObjects holds the server shown in the database tree.
-        pageObjects(1) = dbServer
+        pageObjects(DataEntry.Database) = dbServer
         frmMainApp.tvwDatabaseLO.Select()
         frmMainApp.tvwDatabaseLO.SelectedNode = frmMainApp.tvwDatabaseLO.Nodes(0)
     End Sub

@@ -25,7 +25,7 @@ Partial Public Class frmMainApp
     End Sub
 
     Private Sub PageFieldChanged(ByVal sender As Object, ByVal e As EventArgs)
-        If showingPage Or selectedPage < 2 Then Exit Sub
+        If showingPage Or selectedPage < DataEntry.Generation Then Exit Sub
         If selectedPage = 3 Then
             showingPage = True
             UpdateConfigSettings()
@@ -98,11 +98,11 @@ Partial Public Class frmMainApp
     End Sub
 
     Private Sub cmdBrowseTemplateFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBrowseTemplateFile.Click
-        BrowseFile(dlgOpenFile, 0, txtTemplateFile)
+        BrowseFile(dlgOpenFile, DataEntry.Template, txtTemplateFile)
     End Sub
 
     Private Sub cmdBrowseDatabaseFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBrowseDatabaseFile.Click
-        If BrowseFile(dlgOpenFile, 1, txtDatabaseFile) Then ListDatabases()
+        If BrowseFile(dlgOpenFile, DataEntry.Database, txtDatabaseFile) Then ListDatabases()
     End Sub
 
     Private Sub cmdBrowseOutputFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBrowseOutputFile.Click

@@ -34,7 +34,7 @@ Partial Public Class frmMainApp
         Else
             ShowPageObject(3, layoutConfig, "")
         End If
-        NewPageFile(0)
+        NewPageFile(DataEntry.Template)
     End Sub
 
     ''' <summary>The list each of the four grids shows and writes its rows into.</summary>
@@ -98,15 +98,15 @@ Partial Public Class frmMainApp
     ''' field and a virtual field goes.
     ''' </summary>
     Public Sub RefreshAddDeleteButtons()
-        Dim node As TreeNode = If(selectedPage = 0, tvwTemplateLO.SelectedNode, If(selectedPage = 1, tvwDatabaseLO.SelectedNode, Nothing))
+        Dim node As TreeNode = If(selectedPage = DataEntry.Template, tvwTemplateLO.SelectedNode, If(selectedPage = DataEntry.Database, tvwDatabaseLO.SelectedNode, Nothing))
         Dim kind As String = NodeKind(node)
-        btnAddNewItem.Visible = selectedPage <= 1
-        btnDeleteItem.Visible = selectedPage <= 1
-        btnAddNewItem2.Visible = selectedPage = 0
-        btnGeneratePopulate.Visible = selectedPage = 1 Or selectedPage = 2
-        btnGeneratePopulate.Text = If(selectedPage = 1, "Populate", "Generate")
-        btnAddNewItem.Enabled = If(selectedPage = 0, kind = "root" Or kind = "sec", kind = "tl")
-        btnDeleteItem.Enabled = If(selectedPage = 0, kind = "sec" Or kind = "det" Or (kind = "root" And tvwTemplateLO.Nodes.Count > 1),
+        btnAddNewItem.Visible = selectedPage <= DataEntry.Database
+        btnDeleteItem.Visible = selectedPage <= DataEntry.Database
+        btnAddNewItem2.Visible = selectedPage = DataEntry.Template
+        btnGeneratePopulate.Visible = selectedPage = DataEntry.Database Or selectedPage = DataEntry.Generation
+        btnGeneratePopulate.Text = If(selectedPage = DataEntry.Database, "Populate", "Generate")
+        btnAddNewItem.Enabled = If(selectedPage = DataEntry.Template, kind = "root" Or kind = "sec", kind = "tl")
+        btnDeleteItem.Enabled = If(selectedPage = DataEntry.Template, kind = "sec" Or kind = "det" Or (kind = "root" And tvwTemplateLO.Nodes.Count > 1),
                                    kind = "col" AndAlso CType(node.Tag, Column).IsVirtualField)
     End Sub
 End Class

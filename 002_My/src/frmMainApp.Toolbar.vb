@@ -42,13 +42,13 @@ Partial Public Class frmMainApp
     ''' <summary>A new, unsaved file of the page's kind, shown on the page.</summary>
     Public Sub NewPageFile(ByVal page As Integer)
         Select Case page
-            Case 0
+            Case DataEntry.Template
                 Dim layout As New LayoutTemplate With {.LayoutName = "New Layout", .Version = 2}
                 layout.MainLevels.Add(New MainLevelTemplate With {.LayoutName = "Root Level"})
                 ShowPageObject(page, layout, "")
-            Case 1
+            Case DataEntry.Database
                 ShowPageObject(page, New DatabaseServer With {.Name = "localhost", .DatabaseType = "MySQL"}, "")
-            Case 2
+            Case DataEntry.Generation
                 ShowPageObject(page, New GenerateParameters, "")
             Case 3
                 ShowPageObject(page, New ConfigSettings, "")
@@ -80,12 +80,12 @@ Partial Public Class frmMainApp
         idDirty(page) = False
         showingPage = True
         Select Case page
-            Case 0
+            Case DataEntry.Template
                 CreateTreeView(tvwTemplateLO, item)
-            Case 1
+            Case DataEntry.Database
                 dbServer = item
                 CreateDBLayoutTreeView(tvwDatabaseLO, dbServer)
-            Case 2
+            Case DataEntry.Generation
                 tgenerateParameters = item
                 PopulateGenericFields()
                 ListDatabases()
@@ -104,7 +104,7 @@ Partial Public Class frmMainApp
 
     ''' <summary>Takes the page's values back from the form and writes its file.</summary>
     Public Sub SavePageFile(ByVal page As Integer, ByVal fileName As String)
-        If page = 2 Then UpdateGenericFieldsWithFormValues()
+        If page = DataEntry.Generation Then UpdateGenericFieldsWithFormValues()
         If page = 3 Then UpdateConfigSettings()
         Utils.SaveSerializedFile(fileName, pageObjects(page))
         titleBar(page) = fileName
@@ -114,14 +114,14 @@ Partial Public Class frmMainApp
     End Sub
 
     Private Sub btnAddNewItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddNewItem.Click
-        If selectedPage = 0 Then AddTemplateItem() Else AddVirtualField()
+        If selectedPage = DataEntry.Template Then AddTemplateItem() Else AddVirtualField()
     End Sub
 
     Private Sub btnDeleteItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDeleteItem.Click
-        If selectedPage = 0 Then DeleteTemplateItem() Else DeleteVirtualField()
+        If selectedPage = DataEntry.Template Then DeleteTemplateItem() Else DeleteVirtualField()
     End Sub
 
     Private Sub btnGeneratePopulate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnGeneratePopulate.Click
-        If selectedPage = 1 Then PopulateFromServer() Else GenerateFromForm()
+        If selectedPage = DataEntry.Database Then PopulateFromServer() Else GenerateFromForm()
     End Sub
 End Class
