@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 Public Class DatabasePageTests
-    ''' <summary>The MariaDB server and user that run-tests.sh sets up (002_My/tests/setup.sql).</summary>
+    ''' <summary>The MariaDB server and user that run-tests.sh sets up (App/tests/setup.sql).</summary>
     Private Shared Function TestServer() As DatabaseServer
         Return New DatabaseServer With {.Name = "127.0.0.1", .DatabaseType = "MySQL", .UserName = "codegen", .Password = "codegen"}
     End Function
