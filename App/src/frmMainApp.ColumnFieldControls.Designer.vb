@@ -14,7 +14,7 @@ Partial Class frmMainApp
     Friend WithEvents txtFormat2 As System.Windows.Forms.TextBox
     Public WithEvents lblFormat As System.Windows.Forms.Label
     Friend WithEvents txtFormat As System.Windows.Forms.TextBox
-    Public WithEvents lbltxtColDescription As System.Windows.Forms.Label
+    Public WithEvents lblColDescription As System.Windows.Forms.Label
     Friend WithEvents txtColDescription As System.Windows.Forms.TextBox
     Friend WithEvents chkIsVirtualField As System.Windows.Forms.CheckBox
     Friend WithEvents chkColForeignKey As System.Windows.Forms.CheckBox

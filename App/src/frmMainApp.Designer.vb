@@ -60,7 +60,7 @@ Partial Class frmMainApp
         Me.lblFKConstraintName = New System.Windows.Forms.Label
         Me.txtFKConstraintName = New System.Windows.Forms.TextBox
         Me.chkIsAssociation = New System.Windows.Forms.CheckBox
-        Me.lblAssociation = New System.Windows.Forms.Label
+        Me.lblAssociationType = New System.Windows.Forms.Label
         Me.cboAssociationType = New System.Windows.Forms.ComboBox
         Me.lblDropDownText = New System.Windows.Forms.Label
         Me.txtDropDownText = New System.Windows.Forms.TextBox
@@ -137,7 +137,7 @@ Partial Class frmMainApp
         Me.txtFormat2 = New System.Windows.Forms.TextBox
         Me.lblFormat = New System.Windows.Forms.Label
         Me.txtFormat = New System.Windows.Forms.TextBox
-        Me.lbltxtColDescription = New System.Windows.Forms.Label
+        Me.lblColDescription = New System.Windows.Forms.Label
         Me.txtColDescription = New System.Windows.Forms.TextBox
         Me.chkIsVirtualField = New System.Windows.Forms.CheckBox
         Me.chkColForeignKey = New System.Windows.Forms.CheckBox

@@ -33,7 +33,7 @@ Partial Class frmMainApp
     Friend WithEvents txtCharWidth3 As System.Windows.Forms.TextBox
     Public WithEvents Label142 As System.Windows.Forms.Label
     Public WithEvents Label141 As System.Windows.Forms.Label
-    Public WithEvents lblAssociation As System.Windows.Forms.Label
+    Public WithEvents lblAssociationType As System.Windows.Forms.Label
     Friend WithEvents cboAssociationType As System.Windows.Forms.ComboBox
     Friend WithEvents cboProcessWhat As System.Windows.Forms.ComboBox
     Friend WithEvents lblProcessWhat As System.Windows.Forms.Label

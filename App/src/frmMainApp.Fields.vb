@@ -69,14 +69,17 @@ Partial Public Class frmMainApp
         'load property customizations
         Dim currentPropCustomization As PairValue
         Dim currentPropControl As Control
+        Dim captionControl As Control
         If Not layoutConfig.PropertyCustomizations Is Nothing Then
             For Each currentPropCustomization In layoutConfig.PropertyCustomizations
                 currentPropControl = propertyDict.Item(currentPropCustomization.PropertyID)
                 ' The label's name comes from the control's name with its first three characters
-                ' replaced, e.g. "txtAlign" becomes "lblAlign". After this, the control's Tag
-                ' holds the customization Value instead of its property ID.
-                currentPropControl.Parent.Controls("lbl" + propertyDict.Item(currentPropCustomization.PropertyID).Name.Substring(3)).Text _
-                 = currentPropCustomization.Type
+                ' replaced, e.g. "txtAlign" becomes "lblAlign". A check box takes the caption as its
+                ' own text, and a control with no such label takes none. After this, the control's
+                ' Tag holds the customization Value instead of its property ID.
+                captionControl = currentPropControl.Parent.Controls("lbl" + currentPropControl.Name.Substring(3))
+                If TypeOf (currentPropControl) Is CheckBox Then captionControl = currentPropControl
+                If Not captionControl Is Nothing Then captionControl.Text = currentPropCustomization.Type
                 propertyDict.Item(currentPropCustomization.PropertyID).Tag = currentPropCustomization.Value
             Next
         Else

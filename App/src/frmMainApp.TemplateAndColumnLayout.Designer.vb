@@ -583,7 +583,7 @@ Partial Class frmMainApp
         Me.tabColumnInfo.Controls.Add(Me.lblFKConstraintName)
         Me.tabColumnInfo.Controls.Add(Me.txtFKConstraintName)
         Me.tabColumnInfo.Controls.Add(Me.chkIsAssociation)
-        Me.tabColumnInfo.Controls.Add(Me.lblAssociation)
+        Me.tabColumnInfo.Controls.Add(Me.lblAssociationType)
         Me.tabColumnInfo.Controls.Add(Me.cboAssociationType)
         Me.tabColumnInfo.Controls.Add(Me.lblDropDownText)
         Me.tabColumnInfo.Controls.Add(Me.txtDropDownText)
@@ -660,7 +660,7 @@ Partial Class frmMainApp
         Me.tabColumnInfo.Controls.Add(Me.txtFormat2)
         Me.tabColumnInfo.Controls.Add(Me.lblFormat)
         Me.tabColumnInfo.Controls.Add(Me.txtFormat)
-        Me.tabColumnInfo.Controls.Add(Me.lbltxtColDescription)
+        Me.tabColumnInfo.Controls.Add(Me.lblColDescription)
         Me.tabColumnInfo.Controls.Add(Me.txtColDescription)
         Me.tabColumnInfo.Controls.Add(Me.chkIsVirtualField)
         Me.tabColumnInfo.Controls.Add(Me.chkColForeignKey)
@@ -766,14 +766,14 @@ Partial Class frmMainApp
         Me.chkIsAssociation.Text = "Is Association"
         Me.chkIsAssociation.UseVisualStyleBackColor = True
         '
-        'lblAssociation
+        'lblAssociationType
         '
-        Me.lblAssociation.AutoSize = True
-        Me.lblAssociation.Location = New System.Drawing.Point(353, 31)
-        Me.lblAssociation.Name = "lblAssociation"
-        Me.lblAssociation.Size = New System.Drawing.Size(88, 13)
-        Me.lblAssociation.TabIndex = 6
-        Me.lblAssociation.Text = "Association Type"
+        Me.lblAssociationType.AutoSize = True
+        Me.lblAssociationType.Location = New System.Drawing.Point(353, 31)
+        Me.lblAssociationType.Name = "lblAssociationType"
+        Me.lblAssociationType.Size = New System.Drawing.Size(88, 13)
+        Me.lblAssociationType.TabIndex = 6
+        Me.lblAssociationType.Text = "Association Type"
         '
         'cboAssociationType
         '
@@ -1530,15 +1530,15 @@ Partial Class frmMainApp
         Me.txtFormat.TabIndex = 24
         Me.txtFormat.Tag = "Format"
         '
-        'lbltxtColDescription
+        'lblColDescription
         '
-        Me.lbltxtColDescription.AutoSize = True
-        Me.lbltxtColDescription.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbltxtColDescription.Location = New System.Drawing.Point(8, 115)
-        Me.lbltxtColDescription.Name = "lbltxtColDescription"
-        Me.lbltxtColDescription.Size = New System.Drawing.Size(60, 13)
-        Me.lbltxtColDescription.TabIndex = 21
-        Me.lbltxtColDescription.Text = "Description"
+        Me.lblColDescription.AutoSize = True
+        Me.lblColDescription.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblColDescription.Location = New System.Drawing.Point(8, 115)
+        Me.lblColDescription.Name = "lblColDescription"
+        Me.lblColDescription.Size = New System.Drawing.Size(60, 13)
+        Me.lblColDescription.TabIndex = 21
+        Me.lblColDescription.Text = "Description"
         '
         'txtColDescription
         '

@@ -96,6 +96,9 @@ Public Class GeneratePageTests
         form.btnNewFile.PerformClick()
         TypeRow(form.dgvFieldFunctions, "Width", "Field", "len(FieldName)", "All")
         TypeRow(form.dgvPropCustom, "FixedName", "Class name", "FixedName")
+        TypeRow(form.dgvPropCustom, "Index", "Indexed", "Index")
+        TypeRow(form.dgvPropCustom, "Description", "Summary", "Description")
+        TypeRow(form.dgvPropCustom, "TableSchema", "Owner", "TableSchema")
         Assert.True(form.btnSaveFile.Enabled)
         Dim file As String = IO.Path.Combine(NewFolder(), "my.dbs")
         form.SavePageFile(3, file)
@@ -103,6 +106,6 @@ Public Class GeneratePageTests
         form.LoadPageFile(3, file)
         Dim typed As PairValue = layoutConfig.FieldFunctions.Single
         Assert.Equal({"Width", "Field", "len(FieldName)", "All"}, {typed.PropertyID, typed.Type, typed.Value, typed.Custom})
-        Assert.Equal("Class name", form.lblFixedName.Text)
+        Assert.Equal({"Class name", "Indexed", "Summary"}, {form.lblFixedName.Text, form.tabColumnInfo.Controls("chkIndex").Text, form.lblColDescription.Text})
     End Sub
 End Class
